@@ -1,5 +1,7 @@
 Public Class ClsCilindro
     Private _CodiceTipo As String = "CI"
+    Private Const NessunaSoluzione As Single = ValoreErratoP
+    Private Const Euler As Double = Math.E
 
     ' Punti per il diagramma
     Friend PuntiBaseX() As Integer = {0, 4, 30, 150, 350}
@@ -811,7 +813,7 @@ Public Class ClsCilindro
                     End If
                     'uso la funzione comune per aggiungere nuovi dati
 
-                    AggiungiRigaTrasporto(_CodiceTipo, FoNum, CurvaBiot, Q_Biennein)
+                    AggiungiRigaTrasporto(_CodiceTipo, FoNum, CurvaBiot, Q_Biennein, -1000)
                 Next
 
                 ' The clamp below makes the last value exactly 100, so this test ends the walk

@@ -13,12 +13,12 @@ Module VbAvvio
 
     Friend CartellaArchivi As String = ""
     Friend DatabaseMateriali As String = ""
-    Friend CnDatiMateriali As New OleDbConnection
+    Friend CnDatiMateriali As OleDbConnection
     Friend StringaConMateriali As String = ""
-    Friend DaTipoMateriale As New OleDbDataAdapter
-    Friend DaNomiMateriali As New OleDbDataAdapter
-    Friend DaDatiMateriale As New OleDbDataAdapter
-    Friend DaPermeabilita As New OleDbDataAdapter
+    Friend DaTipoMateriale As OleDbDataAdapter
+    Friend DaNomiMateriali As OleDbDataAdapter
+    Friend DaDatiMateriale As OleDbDataAdapter
+    Friend DaPermeabilita As OleDbDataAdapter
     Friend DsArchivi As New DtsArchivi
     Friend DsCalcoli As New DtsCalcoli
     Friend DataSca As Date

@@ -1,0 +1,3 @@
+Public Class FrmDiagramma_Pelviza
+
+End Class

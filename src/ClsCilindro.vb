@@ -144,7 +144,7 @@ Public Class ClsCilindro
 
     End Sub
     ''' <summary>
-    ''' Builds one Coef_A row per 'CI' Delta_n row, with 4·sin δ/(2δ + sin 2δ) for each eigenvalue
+    ''' Builds one Coef_A row per 'CI' Delta_n row, with 2·J1(δ)/(δ·(J0(δ)² + J1(δ)²)) for each eigenvalue
     ''' in columns 2 to 16. Biot is rounded to 2 decimals below 1 and to 1 decimal otherwise.
     ''' </summary>
     Private Sub Trova_A()
@@ -177,7 +177,7 @@ Public Class ClsCilindro
                 End If
 
 
-                Risultato = CSng(4 * Math.Sin(Detlta_n) / (2 * Detlta_n + Math.Sin(2 * Detlta_n)))
+                Risultato = CSng(2 / Detlta_n * Bessel(1, Detlta_n) / (Bessel(0, Detlta_n) ^ 2 + Bessel(1, Detlta_n) ^ 2))
                 RigaA(Int) = Risultato
 
                 Int += 1
@@ -248,7 +248,7 @@ Public Class ClsCilindro
     Friend Sub TrovaPuntiIniziali()
 
         Dim Prova As Single = Rnd(2)
-        For Each Rgo As Object In DsCalcoli.PuntiDiagramma.Rows
+        For Each Rgo As Object In DsCalcoli.PuntiDiagramma.Select("CodiceTipo ='" & _CodiceTipo & "'")
             Dim InvBiot As Single = Rgo.Item("InvBiot")
             Dim Biot As Single = Rgo.Item("Biot")
 

@@ -508,7 +508,7 @@ FINECALCOLO:
         Dim xL As Single
         Dim VlteTa As Single
 
-        For Each PuntoDiagramma In DsCalcoli.PuntiDiagramma.Rows
+        For Each PuntoDiagramma In DsCalcoli.PuntiDiagramma.Select("CodiceTipo ='" & _CodiceTipo & "'")
             InversoBiot = CSng(PuntoDiagramma.Item("InvBiot"))
             VlBiot = CSng(PuntoDiagramma.Item("Biot"))
             ValoreFoInizio = 0.1

@@ -79,7 +79,7 @@ Public Class ClsSfera
             VbRiga(1) = Math.Round(VbIncremento, nDecimali)
             Do
                 Try
-                    VbDeltan = TrovaValoreDeltan(VbIncremento, CInt(VbVal_Rad))
+                    VbDeltan = TrovaValoreDeltan(VbIncremento, Cicla)
                     If VbDeltan <= -20000 Then Exit Do
 
                     Dim aDeltan As Single = Math.Round(VbDeltan, 6)
@@ -154,7 +154,7 @@ Public Class ClsSfera
                 If VbVal_Rad <= -20000 Then Exit Sub
 
                 ' For δ = π/2 this gives 4/π ≈ 1.2732.
-                aA = 4 * Math.Sin(VbVal_Rad) / (2 * VbVal_Rad + Math.Sin(2 * VbVal_Rad))
+                aA = 4 * (Math.Sin(VbVal_Rad) - VbVal_Rad * Math.Cos(VbVal_Rad)) / ((2 * VbVal_Rad) - Math.Sin(2 * VbVal_Rad))
 
                 RigaCoeff(Cicla) = aA
 
@@ -304,7 +304,7 @@ Public Class ClsSfera
 
         While Cicla <= Mdelta.Count - 1
             Try
-                Dim Deltan As Single = TrovaValoreDeltan(Biot, CInt(Aux))
+                Dim Deltan As Single = TrovaValoreDeltan(Biot, Cicla)
 
                 If Deltan <= -20000 Then Exit Sub
 
@@ -639,7 +639,7 @@ PassaAllaSuccessivaFo:
         Dim Res As Single = Rnd(2)
         Dim aRiga As Object, Biot As Single, Fo As Single, TetaFo As Single, aInvBiot As Single
 
-        For Each aRiga In VbAvvio.DsCalcoli.PuntiDiagramma.Rows
+        For Each aRiga In VbAvvio.DsCalcoli.PuntiDiagramma.Select("CodiceTipo ='" & _CodiceTipo & "'")
 
             aInvBiot = aRiga.Item("InvBiot")
             Biot = aRiga.Item("Biot")

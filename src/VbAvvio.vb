@@ -179,6 +179,7 @@ Module VbAvvio
             ' computed.
             C_Lastra.TrovaPuntiCorrezione()
             C_Cilindro.TrovaPuntiCorrezione()
+            C_Sfera.TrovaPuntiCorrezione()
             MdiInizio.ShowDialog()
 
         Catch ex As Exception
@@ -358,12 +359,12 @@ Module VbAvvio
             ' starts in its own folder.
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\PuntiDiagramma.xml") Then
             Else
-                Dim DatiMat As String = "PuntiDiagramma.XML"
+                Dim DatiMat As String = "PuntiDiagramma.xml"
                 DsCalcoli.PuntiDiagramma.WriteXml(DatiMat)
             End If
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\Delta_n.xml") Then
             Else
-                Dim DatiMat As String = "Delta_n.XML"
+                Dim DatiMat As String = "Delta_n.xml"
                 DsCalcoli.Delta_n.WriteXml(DatiMat)
             End If
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\Coef_A.XML") Then

@@ -49,7 +49,7 @@ L0:
   Private Sub LstTabelleDsCalcoli_Click(sender As Object, e As EventArgs) Handles LstTabelleDsCalcoli.Click, LstTabelleDsCalcoli.SelectedIndexChanged
     Dim Tabella As String = LstTabelleDsCalcoli.SelectedItem.ToString
     Try
-
+      GrdTabelle.DataSource = VbAvvio.DsCalcoli.Tables(Tabella)
     Catch ex As Exception
       ShowError()
     End Try
@@ -138,5 +138,6 @@ L0:
     DvPunti.RowFilter = Nothing
     DvDelta_n.RowFilter = Nothing
     DvCoef_A.RowFilter = Nothing
+    VbAvvio.DsCalcoli.PuntiTrasportoTermico.DefaultView.RowFilter = Nothing
   End Sub
 End Class

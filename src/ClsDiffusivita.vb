@@ -112,13 +112,13 @@ Public Class ClsDiffusivita
             ElseIf _k > ValoreErrato And cp1 > ValoreErrato Then
                 mv = _k / (_dif * cp1)
             Else
-                VbFunzioniGenerali.AggiungiDatoErrore(DatoErrore, _DatoErrore_Routine)
                 DatoErrore = "Errore nei dati inseriti  "
+                VbFunzioniGenerali.AggiungiDatoErrore(DatoErrore, _DatoErrore_Routine)
                 Return False
             End If
         Else
-            VbFunzioniGenerali.AggiungiDatoErrore(DatoErrore, _DatoErrore_Routine)
             DatoErrore = "Errore nei dati inseriti   "
+            VbFunzioniGenerali.AggiungiDatoErrore(DatoErrore, _DatoErrore_Routine)
             Return False
         End If
 

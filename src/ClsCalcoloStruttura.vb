@@ -331,11 +331,6 @@ Public Class ClsCalcoloStruttura
             AggiungiDatoErrore(DatoErrore, _DatoErrore_Routine)
             Return False
         End If
-        If Temp_iniz = ValoreErrato Or Temp_fin = ValoreErrato Then
-            DatoErrore = "Errore: Manca una delle due temperature "
-            AggiungiDatoErrore(DatoErrore, _DatoErrore_Routine)
-            Return False
-        End If
         Try
             '-------Qui Calcolo il caso di Slab dove ricavo il numero di biot
 
@@ -362,6 +357,11 @@ Public Class ClsCalcoloStruttura
             ' Returns False without adding an error text.
             If C_NumeroBiot.CalcoloEffettuato = False Then
 
+                Return False
+            End If
+            If Temp_iniz = ValoreErrato Or Temp_fin = ValoreErrato Then
+                DatoErrore = "Errore: Manca una delle due temperature "
+                AggiungiDatoErrore(DatoErrore, _DatoErrore_Routine)
                 Return False
             End If
             ' qui ho il numero di biot e le correzioni dell'angolo estremo

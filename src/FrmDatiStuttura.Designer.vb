@@ -112,7 +112,6 @@ Partial Class FrmDatiStuttura
         'CmbTipoMateriale
         '
         Me.CmbTipoMateriale.FormattingEnabled = True
-        Me.CmbTipoMateriale.Items.AddRange(New Object() {"Acqua", "Olio"})
         Me.CmbTipoMateriale.Location = New System.Drawing.Point(13, 35)
         Me.CmbTipoMateriale.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.CmbTipoMateriale.Name = "CmbTipoMateriale"

@@ -692,8 +692,7 @@ FINECALCOLO:
             VlFoPunto = VlPuntoCorrente / _Biot / _Biot
             VlOld = TrovaQ_Bi(_Biot, VlFoPunto, 18)
             AggiungiRigaTrasporto(_CodiceTipo, VlFoPunto, _Biot, VlOld, VlPuntoCorrente, Corrente)
-            ' This coarse pass ends once Q/Q0 exceeds 0.85 or the point reaches 10000. Only its
-            ' rows pass the Corrente flag.
+            ' This coarse pass ends once Q/Q0 exceeds 0.85 or the point reaches 10000.
             If VlOld > 0.85 Then Exit Do
             If VlPuntoCorrente >= 10000 Then Exit Do
             If Math.Abs(1 - VlOld) < 0.001 And VlPuntoCorrente < 10000 Then
@@ -732,7 +731,7 @@ FINECALCOLO:
         Do 'Prendo i rimanenti
             VlFoPunto = VlPuntoCorrente / _Biot / _Biot
             VlOld = TrovaQ_Bi(_Biot, VlFoPunto, 18)
-            AggiungiRigaTrasporto(_CodiceTipo, VlFoPunto, _Biot, VlOld, VlPuntoCorrente, False)
+            AggiungiRigaTrasporto(_CodiceTipo, VlFoPunto, _Biot, VlOld, VlPuntoCorrente, Corrente)
             If VlPuntoCorrente >= 10000 Then Return
             ' Once Q/Q0 is within 0.001 of 1, the point jumps to 10000; the next pass writes that
             ' row and returns.
@@ -770,7 +769,7 @@ FINECALCOLO:
         Dim Biot As Single = 0.001
         Do While Biot <= 100
             Dim Qi As Double = TrovaQ_Bi(Biot, _Fo, 18)
-            AggiungiRigaTrasporto(_CodiceTipo, _Fo, Biot, Qi, -1000, False)
+            AggiungiRigaTrasporto(_CodiceTipo, _Fo, Biot, Qi, -1000, Corrente)
 
 
             Select Case Biot

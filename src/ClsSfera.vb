@@ -885,7 +885,7 @@ PassaAllaSuccessivaFo:
 
             VbFo = VbDeltaFo / _Biot / _Biot
             VbQt2 = TrovaQ_Bi(_Biot, VbFo, 18)
-            AggiungiRigaTrasporto(_CodiceTipo, VbFo, _Biot, VbQt2, VbDeltaFo, False)
+            AggiungiRigaTrasporto(_CodiceTipo, VbFo, _Biot, VbQt2, VbDeltaFo, Corrente)
             If VbDeltaFo >= 10000 Then Exit Do
             ' *********************************
             If Math.Abs(1 - VbQt2) < 0.001 And VbDeltaFo < 10000 Then
@@ -920,7 +920,7 @@ PassaAllaSuccessivaFo:
 
             VbQt = TrovaQ_Bi(VbBiot, _Fo, 18)
             ' -1000 goes in the argument where the Biot sweep passes its Bi²Fo value.
-            AggiungiRigaTrasporto(_CodiceTipo, _Fo, VbBiot, VbQt, -1000, False)
+            AggiungiRigaTrasporto(_CodiceTipo, _Fo, VbBiot, VbQt, -1000, Corrente)
 
             Select Case VbBiot
                 Case Is < 0.01

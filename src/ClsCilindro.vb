@@ -865,14 +865,14 @@ Public Class ClsCilindro
 
 
         If _Biot > NessunaSoluzione Then
-            Stringa = "Biot = '" & _Biot & "' and Bi2_Fo > 0"
+            Stringa = "CodiceTipo = '" & _CodiceTipo & "' and Biot = '" & _Biot & "' and Bi2_Fo > 0"
             If DsCalcoli.PuntiTrasportoTermico_Corrente.Select(Stringa).Count <= 0 Then
                 TrovaPuntiTrasportoTermico_Biot(_Biot, True)
             End If
 
         End If
         If _Fo > NessunaSoluzione Then
-            Stringa = " Fo = '" & _Fo & "' and Bi2_Fo < -100 "
+            Stringa = "CodiceTipo = '" & _CodiceTipo & "' and Fo = '" & _Fo & "' and Bi2_Fo < -100 "
             If DsCalcoli.PuntiTrasportoTermico_Corrente.Select(Stringa).Count <= 0 Then
                 TrovaPuntiTrasportoTermico_Fo(_Fo, True)
             End If

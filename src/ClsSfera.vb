@@ -787,14 +787,14 @@ PassaAllaSuccessivaFo:
         Dim VbSelett As String = ""
 
         If _Biot > -20000 Then
-            VbSelett = "Biot = '" & _Biot & "' and Bi2_Fo > 0"
+            VbSelett = "CodiceTipo = '" & _CodiceTipo & "' and Biot = '" & _Biot & "' and Bi2_Fo > 0"
 
             If VbAvvio.DsCalcoli.PuntiTrasportoTermico_Corrente.Select(VbSelett).Count <= 0 Then
                 TrovaPuntiTrasportoTermico_Biot(_Biot, True)
             End If
         End If
         If _Fo > -20000 Then
-            VbSelett = " Fo = '" & _Fo & "' and Bi2_Fo < -100 "
+            VbSelett = "CodiceTipo = '" & _CodiceTipo & "' and Fo = '" & _Fo & "' and Bi2_Fo < -100 "
             If VbAvvio.DsCalcoli.PuntiTrasportoTermico_Corrente.Select(VbSelett).Count <= 0 Then
                 TrovaPuntiTrasportoTermico_Fo(_Fo, True)
             End If

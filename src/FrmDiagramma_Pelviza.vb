@@ -114,7 +114,7 @@ Public Class FrmDiagramma_Pelviza
             If Not Riga.IsNull("FoFin") Then Punti.Add(New PointF(TrovaXFo(Riga("FoFin")), Y(Riga("TetaFin"))))
             DisegnaCurva(Punti, ColorePredefLineaMem)
             If Punti.Last.X - UltimaEtichetta < 24 Then Continue For
-            ImgCorrente.DrawString(Riga("InvBiot").ToString, Me.Font, Brushes.Black, Punti.Last.X - 8, Punti.Last.Y - 14)
+            ImgCorrente.DrawString(Riga("InvBiot").ToString, Me.Font, Brushes.Black, Punti.Last.X - 16, Punti.Last.Y - 14)
             UltimaEtichetta = Punti.Last.X
         Next
     End Sub

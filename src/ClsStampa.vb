@@ -75,7 +75,8 @@ Public Class ClsStampa
     End Function
 
     ''' <summary>
-    ''' Page handler: fills the table body starting at row 0, then prints every cell of the array.
+    ''' Page handler: fills the table body from the first row not yet printed down to the page foot,
+    ''' then prints every cell of the array.
     ''' </summary>
     Private Sub StampaTabellaDeltan_StampaPagina(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs)
 
@@ -86,21 +87,21 @@ Public Class ClsStampa
         Dim TotColonneGriglia As Integer
         Dim TotRigheGriglia As Integer
 
-        TotColonneGriglia = DsCalcoli.Delta_n.Columns.Count
-        TotRigheGriglia = FrmTabelle.GrdCoefficientiDelta.Rows.Count + 1
+        TotColonneGriglia = TabellaDati.Columns.Count
+        TotRigheGriglia = GrigliaDati.Rows.Count + 1
 
         ' Both bounds are inclusive upper indices, so the array has one row and one column more
         ' than the counts. With a grid of 10 rows and a table of 5 columns it is 12 by 6. Rows
-        ' come from the on-screen grid, columns from the Delta_n table of DsCalcoli.
+        ' come from GrigliaDati, columns from TabellaDati.
         Dim DatiStampaDeltan(TotRigheGriglia, TotColonneGriglia) As FunzioniStampa.TipoDatiStampa
         ' Slots 0 to 7. StampaNotaBene writes exactly 1 to 7, so this is the smallest size it
         ' accepts.
         Dim DatiStampaNotaBene(7) As FunzioniStampa.TipoDatiStampa
         Dim RigaPartenza As Integer
 
-        RigaPartenza = 0
+        RigaPartenza = _RigaIniziale
 
-        StampaCorpoTabellaDeltan(DatiStampaDeltan, FrmTabelle.GrdCoefficientiDelta, RigaPartenza, e)
+        StampaCorpoTabellaDeltan(DatiStampaDeltan, GrigliaDati, RigaPartenza, e)
         Dim DatoStampaDatiInizio As FunzioniStampa.TipoDatiStampa
 
         For idato As Integer = 1 To 35
@@ -111,14 +112,17 @@ Public Class ClsStampa
 
         Dim DatoStampa As FunzioniStampa.TipoDatiStampa
         ' Row 0 is skipped, and every column from 0 up to the column count is sent to
-        ' StampaTestoCor. HasMorePages is never set, so the document always ends after this one
-        ' page.
+        ' StampaTestoCor. Rows left for later pages are empty here and draw nothing.
         For ri As Integer = 1 To TotRigheGriglia
             For c As Integer = 0 To TotColonneGriglia
                 DatoStampa = DatiStampaDeltan(ri, c)
                 FunzioniStampa.StampaTestoCor(DatoStampa, e)
             Next
         Next
+        ' Another page follows from the first row not printed. After the last page the start goes
+        ' back to row 0, so printing from the preview starts again from the top.
+        e.HasMorePages = RigaPartenza < GrigliaDati.Rows.Count
+        _RigaIniziale = If(e.HasMorePages, RigaPartenza, 0)
 
         Dim DatoStampaNotaBene As FunzioniStampa.TipoDatiStampa
 

@@ -122,7 +122,11 @@ Public Class ClsStampaCorpoReporter
 
             ' When the grid allows adding rows, Rows also holds the new-row line. Its Nothing
             ' values become empty text.
-            For Each DriRig As DataGridViewRow In DatiGriglia.Rows 'corpo(ogni riga  contiene un certificato)
+            ' Starts at grid row IndiceCor and stops before the row that would cross the page foot,
+            ' leaving in IndiceCor the first row not laid out, where the next page starts.
+            For IndiceCor = IndiceCor To DatiGriglia.Rows.Count - 1 'corpo(ogni riga  contiene un certificato)
+                If PosiY + AltezzaRiga * 1.2 > posiYFin Then Exit For
+                Dim DriRig As DataGridViewRow = DatiGriglia.Rows(IndiceCor)
                 For Colonna = 0 To NC - 1
 
                     Dim DataGridCol As DataGridViewCell = DriRig.Cells(Colonna) 'prende la cella corrispondente al nome del ritardo

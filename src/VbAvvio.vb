@@ -100,6 +100,7 @@ Module VbAvvio
         Try
             DatiStampante = New System.Drawing.Printing.PrintDocument
             FoglioStampante = New ClsPaginaStampa
+            FunzioniStampa.ImpostaDocumentoCampione()
             ' Shown modeless so the computation below keeps running while the form displays
             ' progress.
             FrmAvvisaAvvioCalcoliIniziali.Show()

@@ -965,7 +965,6 @@ Partial Class FrmTabelle
     '
     'CmdStampaTabellaDeltan
     '
-    Me.CmdStampaTabellaDeltan.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
     Me.CmdStampaTabellaDeltan.BackColor = System.Drawing.SystemColors.ButtonFace
     Me.CmdStampaTabellaDeltan.Cursor = System.Windows.Forms.Cursors.Arrow
     Me.CmdStampaTabellaDeltan.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

@@ -14,12 +14,12 @@ Public Class FrmTabelleTest
 
         Finestre.FrmTabelle.CmbTipoStruttura.Focus()
         Finestre.FrmTabelle.CmbTipoStruttura.SelectedValue = "SF"
-        For Each Griglia In Griglie
+        For Each Griglia As DataGridView In Griglie
             Assert.Equal(New String() {"SF"}, Codici(Griglia))
         Next
 
         Finestre.FrmTabelle.CdTutti.PerformClick()
-        For Each Griglia In Griglie
+        For Each Griglia As DataGridView In Griglie
             Assert.Equal(CType(Griglia.DataSource, DataView).Table.Rows.Count, CType(Griglia.DataSource, DataView).Count)
             Assert.Equal(3, Codici(Griglia).Length)
         Next

@@ -309,9 +309,11 @@ Public Class ClsCalcoloStruttura
     End Property
     Friend Overridable Function CalcolaStruttura() As Boolean
         Dim Result As Boolean = False
-        ' Clears the previous errors and all three helpers' results, so a failed run leaves no
-        ' stale values.
+        ' Clears the previous errors, the times and all three helpers' results, so a failed run
+        ' leaves no stale values.
         DsCalcoli.DatoErrore.Clear()
+        _TempoNecessario = ValoreErrato
+        _TempoNecessarioCentroTrave = ValoreErrato
         C_NumeroBiot.AzzeraValori()
         C_Diffusivita.AzzeraValori()
         C_Struttura.AzzeraValori()
@@ -417,10 +419,9 @@ Public Class ClsCalcoloStruttura
                 Dim Str As String = "Temperatura  =  " & NewTempFin.ToString
                 MsgBar(Str, 0)
             Loop While NewTempFin < Temp_fin And NewTempFin > -150 And passatempo < 540000
-            ' This is the time already advanced by the last step, so it is one step past the
-            ' instant whose temperature met the exit test. The Single is rounded into an Int32
-            ' number of seconds.
-            _TempoNecessario = passatempo
+            ' The last step is taken back, to the instant whose temperature met the exit test. The
+            ' Single is rounded into an Int32 number of seconds.
+            _TempoNecessario = passatempo - PassoTempo
         Catch ex As Exception
             Call MostraErrore(ex, "Calcolo albero")
             Return False
@@ -436,8 +437,10 @@ Public Class ClsCalcoloStruttura
         '--------------------hHo già caricato _NumeroBiot (solo per geometria slab)
         '        lunghezza di riferimento della trave
         Dim Temp_Point1 As Single = (Me.TemperaturaCentroTrave(False) - Me.TemperaturaFinale(False)) / (Me.TemperaturaIniziale(False) - Me.TemperaturaFinale(False))
-        ' theta must be strictly between 0 and 1 for Log to give a positive time. Above 1 the time
-        ' is negative, and at 0 or below Log is not finite.
+        ' theta must be above 0 and at most 1 for Log to give a time that is not negative: above 1
+        ' the time is negative, and at 0 or below Log is not finite. A centre temperature left
+        ' unassigned gives such a theta, and the centre time stays unassigned.
+        If Not (Temp_Point1 > 0 And Temp_Point1 <= 1) Then Return ValoreErrato
         Dim InvBiot As Single = C_NumeroBiot.Inverso_Biot
         ' tau = -(1/Bi) * ln(theta). For example, theta 0.5 with 1/Bi = 2 gives tau = 1.386.
         Dim Tau As Single = -InvBiot * Log(Temp_Point1)

@@ -468,7 +468,7 @@ Public Class ClsCilindro
                         Exit Do
 
                     Else
-                        RigaD(Int + 1) = Math.Round(Delta_n, 5)
+                        RigaD(Int + 2) = Math.Round(Delta_n, 5)
                     End If
 
                 Catch ex As Exception
@@ -908,13 +908,14 @@ Public Class ClsCilindro
         AggiungiRigaTrasporto(_CodiceTipo, VariBiennein, _Biot, Q, Bienne, Corrente)
         Conteggio2 = Bienne
 
-        ' After the first point at 0.00001, the walk continues from 0.01 for Bi ≥ 5 and from 0.001
-        ' for Bi ≥ 1.
+        ' After the first point at 0.00001, the walk continues from 0.01 for Bi ≥ 5, from 0.001
+        ' for Bi ≥ 1, and from the next step, 0.00002, below.
         If _Biot >= 5 Then
             Conteggio2 *= 1000
         ElseIf _Biot >= 1 Then
             Conteggio2 *= 100
-
+        Else
+            Conteggio2 += BiennePrec
         End If
 
         While True
@@ -922,14 +923,12 @@ Public Class ClsCilindro
 
             Q = TrovaQ_Bi(m_delta, _Biot, VariBiennein, NumeroDelta)
 
-            AggiungiRigaTrasporto(_CodiceTipo, VariBiennein, _Biot, Q, Conteggio2, Corrente)
-
-            ' This coarse pass runs up to Q = 0.85. The second loop continues from the same Bi²Fo,
-            ' with steps mostly ten times smaller.
+            ' This coarse pass runs up to Q = 0.85. The second loop writes that Bi²Fo and continues
+            ' from it, with steps mostly ten times smaller.
             If Q > 0.85 Then Exit While
-            If Conteggio2 >= 10000 Then
-                Exit While
-            ElseIf Math.Abs(1 - Q) < 0.001 And Conteggio2 < 10000 Then
+            If Conteggio2 >= 10000 Then Exit While
+            AggiungiRigaTrasporto(_CodiceTipo, VariBiennein, _Biot, Q, Conteggio2, Corrente)
+            If Math.Abs(1 - Q) < 0.001 And Conteggio2 < 10000 Then
                 Conteggio2 = 10000
             Else
 

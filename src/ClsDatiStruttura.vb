@@ -154,7 +154,6 @@ Public Class ClsDatiStruttura
             L_Rif = LunghezzaRiferimento_Rettantolo()
             Dim b1 As Integer = _b
             Dim h1 As Integer = _h
-            L_Rif = ValoreErrato
             ' E.g. b = 0.3 and h = 0.5 give 0.15.
             Area = Math.Round(_b * _h, 5)
         End If
@@ -198,9 +197,13 @@ Public Class ClsDatiStruttura
     End Function
 
 
-    Private Function LunghezzaRiferimento_Rettantolo() As Boolean
+    ''' <summary>
+    ''' Half the smaller side, the distance from the centre to the nearest face, as the radius is
+    ''' for the circle. E.g. b = 0.2 and h = 0.5 give 0.1.
+    ''' </summary>
+    Private Function LunghezzaRiferimento_Rettantolo() As Single
 
-        Return False
+        Return Math.Min(_b, _h) / 2
 
     End Function
 

@@ -682,19 +682,23 @@ FINECALCOLO:
 
         VlPuntoCorrente = Preci
 
-        ' The stepped points start at 0.01 for Biot ≥ 5, at 0.001 for Biot ≥ 1, else at 0.00001.
+        ' The stepped points start at 0.01 for Biot ≥ 5, at 0.001 for Biot ≥ 1, else at 0.00002,
+        ' the step after the first row.
         If _Biot >= 5 Then
             VlPuntoCorrente = VlPuntoCorrente * 1000
         ElseIf _Biot >= 1 Then
             VlPuntoCorrente = VlPuntoCorrente * 100
+        Else
+            VlPuntoCorrente += PrecisioneCorrente
         End If
         Do  'Prendo i primo punti
             VlFoPunto = VlPuntoCorrente / _Biot / _Biot
             VlOld = TrovaQ_Bi(_Biot, VlFoPunto, 18)
-            AggiungiRigaTrasporto(_CodiceTipo, VlFoPunto, _Biot, VlOld, VlPuntoCorrente, Corrente)
-            ' This coarse pass ends once Q/Q0 exceeds 0.85 or the point reaches 10000.
+            ' This coarse pass ends once Q/Q0 exceeds 0.85 or the point reaches 10000, and the
+            ' pass below writes that point.
             If VlOld > 0.85 Then Exit Do
             If VlPuntoCorrente >= 10000 Then Exit Do
+            AggiungiRigaTrasporto(_CodiceTipo, VlFoPunto, _Biot, VlOld, VlPuntoCorrente, Corrente)
             If Math.Abs(1 - VlOld) < 0.001 And VlPuntoCorrente < 10000 Then
                 VlPuntoCorrente = 10000
             Else

@@ -829,11 +829,13 @@ PassaAllaSuccessivaFo:
         VbDeltaFo = VbDeltaIniziale ' Salvo il valore iniziale
 
         ' The first point is always at Bi²Fo = 0.00001. Larger Biot numbers then jump ahead to
-        ' 0.01 (Bi ≥ 5) or 0.001 (Bi ≥ 1).
+        ' 0.01 (Bi ≥ 5) or 0.001 (Bi ≥ 1), smaller ones go on from the next step, 0.00002.
         If _Biot >= 5 Then
             VbDeltaFo = VbDeltaFo * 1000
         ElseIf _Biot >= 1 Then
             VbDeltaFo = VbDeltaFo * 100
+        Else
+            VbDeltaFo += VbAggFo
         End If
 
 
@@ -841,12 +843,12 @@ PassaAllaSuccessivaFo:
 
             VbFo = VbDeltaFo / _Biot / _Biot
             VbQt3 = TrovaQ_Bi(_Biot, VbFo, 18)
-            AggiungiRigaTrasporto(_CodiceTipo, VbFo, _Biot, VbQt3, VbDeltaFo, Corrente)
 
             ' Phase one uses coarse steps until Q/Q0 passes 0.85 or Bi²Fo reaches 10000. Phase two
-            ' continues from the same Bi²Fo with finer steps.
+            ' writes that Bi²Fo and continues from it with finer steps.
             If VbQt3 > 0.85 Then Exit Do
             If VbDeltaFo >= 10000 Then Exit Do
+            AggiungiRigaTrasporto(_CodiceTipo, VbFo, _Biot, VbQt3, VbDeltaFo, Corrente)
 
             ' *********************************
             If Math.Abs(1 - VbQt3) < 0.001 And VbDeltaFo < 10000 Then

@@ -224,9 +224,13 @@ Module VbAvvio
         Catch ex As Exception
 
         End Try
-        ' If the file still exists after the silent attempt above, this delete runs outside any
-        ' Try, so its exception reaches the caller instead of returning False.
-        If My.Computer.FileSystem.FileExists(Application.StartupPath & "\PensSET.dat") Then My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\PensSET.dat")
+        ' If the file still exists after the silent attempt above, it is deleted once more, and a
+        ' file that cannot be deleted returns False.
+        Try
+            If My.Computer.FileSystem.FileExists(Application.StartupPath & "\PensSET.dat") Then My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\PensSET.dat")
+        Catch ex As Exception
+            Return False
+        End Try
         Try
             ' The file was deleted just above, so append mode still produces a fresh two-line
             ' file: archive folder first, then materials database, the order LeggePensSET reads
@@ -355,28 +359,27 @@ Module VbAvvio
         Try
 
 
-            ' The existence test uses Application.StartupPath, while WriteXml gets a name relative
-            ' to the current directory; the two refer to the same file only when the process
-            ' starts in its own folder.
+            ' Each file is written in Application.StartupPath, where its existence is tested,
+            ' whatever folder the process starts in.
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\PuntiDiagramma.xml") Then
             Else
-                Dim DatiMat As String = "PuntiDiagramma.xml"
+                Dim DatiMat As String = Application.StartupPath & "\PuntiDiagramma.xml"
                 DsCalcoli.PuntiDiagramma.WriteXml(DatiMat)
             End If
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\Delta_n.xml") Then
             Else
-                Dim DatiMat As String = "Delta_n.xml"
+                Dim DatiMat As String = Application.StartupPath & "\Delta_n.xml"
                 DsCalcoli.Delta_n.WriteXml(DatiMat)
             End If
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\Coef_A.XML") Then
             Else
-                Dim DatiMat As String = "Coef_A.XML"
+                Dim DatiMat As String = Application.StartupPath & "\Coef_A.XML"
                 DsCalcoli.Coef_A.WriteXml(DatiMat)
             End If
 
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\PuntiTrasportoTermico.XML") Then
             Else
-                Dim DatiMat As String = "PuntiTrasportoTermico.XML"
+                Dim DatiMat As String = Application.StartupPath & "\PuntiTrasportoTermico.XML"
                 DsCalcoli.PuntiTrasportoTermico.WriteXml(DatiMat)
             End If
 
@@ -398,17 +401,17 @@ Module VbAvvio
             ' As in the save, each table is read only if its own file exists, so a partial set of
             ' files loads only part of the data.
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\PuntiDiagramma.xml") Then
-                DsCalcoli.PuntiDiagramma.ReadXml("PuntiDiagramma.xml")
+                DsCalcoli.PuntiDiagramma.ReadXml(Application.StartupPath & "\PuntiDiagramma.xml")
             End If
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\Delta_n.xml") Then
-                DsCalcoli.Delta_n.ReadXml("Delta_n.xml")
+                DsCalcoli.Delta_n.ReadXml(Application.StartupPath & "\Delta_n.xml")
             End If
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\Coef_A.XML") Then
-                DsCalcoli.Coef_A.ReadXml("Coef_A.XML")
+                DsCalcoli.Coef_A.ReadXml(Application.StartupPath & "\Coef_A.XML")
             End If
 
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\PuntiTrasportoTermico.XML") Then
-                DsCalcoli.PuntiTrasportoTermico.ReadXml("PuntiTrasportoTermico.XML")
+                DsCalcoli.PuntiTrasportoTermico.ReadXml(Application.StartupPath & "\PuntiTrasportoTermico.XML")
             End If
 
         Catch ex As Exception

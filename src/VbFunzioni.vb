@@ -249,8 +249,9 @@ Module VbFunzioni
         n = 0
 
         ' The step is rounded to one decimal. For example, xmax = 10 and Nmax = 30 give 0.3
-        ' instead of 0.333, so rows lie at 0, 0.3, 0.6 and so on up to xmax.
-        Passo = Round(xmax / Nmax, 1)
+        ' instead of 0.333, so rows lie at 0, 0.3, 0.6 and so on up to xmax. A step that rounds to
+        ' 0 (xmax / Nmax below 0.05) becomes 0.1, or the loop below would never end.
+        Passo = Max(Round(xmax / Nmax, 1), 0.1)
         For valore0 = 0 To xmax Step Passo
             riga = DsCalcoli.Funzioni_Bessel.NewRow 'riga deve essere considerata la riga della tabella delle funzioni di Bessel
             riga(0) = n

@@ -217,7 +217,8 @@ Module VbFunzioniGenerali
         Dim lmin As Integer = 0
         Dim lmax As Integer = 0
         ' Rounds inward to multiples of Quoto. Example: 12.3, 47.8, step 10 gives 13 -> 20 and 47
-        ' -> 40. A Quoto of 0 raises DivideByZeroException, which is not caught here.
+        ' -> 40; a negative maximum -12.3 gives -13 -> -20. A Quoto of 0 raises
+        ' DivideByZeroException, which is not caught here.
         lmin = Math.Ceiling(Vmin)
         Min = Math.DivRem(lmin, Quoto, RestoMin)
         Rmin = Min * Quoto
@@ -225,6 +226,7 @@ Module VbFunzioniGenerali
         lmax = Math.Floor(Vmax)
         Max = Math.DivRem(lmax, Quoto, RestoMax)
         Rmax = Max * Quoto
+        If RestoMax < 0 Then Rmax = Rmax - Quoto
     End Sub
 
     Friend Sub TrovaIntervalloEsterno(ByVal Vmin As Single, ByVal Vmax As Single, ByVal Quoto As Integer,
@@ -236,10 +238,11 @@ Module VbFunzioniGenerali
         Dim lmin As Integer = 0
         Dim lmax As Integer = 0
         ' Rounds outward to multiples of Quoto. Example: 12.3, 47.8, step 10 gives 12 -> 10 and 48
-        ' -> 50.
+        ' -> 50; a negative minimum -12.3 gives -13 -> -20.
         lmin = Math.Floor(Vmin)
         Min = Math.DivRem(lmin, Quoto, RestoMin)
         Rmin = Min * Quoto
+        If RestoMin < 0 Then Rmin = Rmin - Quoto
         lmax = Math.Ceiling(Vmax)
         Max = Math.DivRem(lmax, Quoto, RestoMax)
         Rmax = Max * Quoto

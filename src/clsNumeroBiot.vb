@@ -222,6 +222,13 @@ Public Class ClsNumeroBiot
 
 #End Region
 
+        ' With Biot 0 or below, x/Biot never falls below J0/J1 and no root can be found.
+        If Biot <= 0 Then
+            DatoErrore = "Errore: il numero di Biot deve essere maggiore di zero"
+            AggiungiDatoErrore(DatoErrore, _DatoErrore_Routine)
+            Return False
+        End If
+
 #Region "Esegui Integrazione matrici Deltan e An"
 
         ' The zeros are recomputed on every recalculation, whatever the inputs.
@@ -250,8 +257,9 @@ Public Class ClsNumeroBiot
 #Region "Verifica condizione limite"
 
         Dim Val As Single
-        ' Precisione holds the x being scanned: it starts at 0.1 and moves 0.5 per pass.
-        Dim Precisione As Single = 0.1
+        ' Precisione holds the x being scanned: it starts just past the zero of J1 at 0, as it
+        ' restarts past the next zero after each root, and moves 0.5 per pass.
+        Dim Precisione As Single = 0.0001
         Dim Passofisso As Single = 0.5
         Dim Passo = 0
 
@@ -272,9 +280,11 @@ Public Class ClsNumeroBiot
                         ' Arrotonda il valore
                         Deltan(Passo) = Val
 
-                        ' The scan restarts from the root rounded to one decimal, plus 0.5, so the
-                        ' same root is not picked up again. Example: 1.256 gives 1.3, then 1.8.
-                        Precisione = Math.Round(Val, 1)
+                        ' The next root lies just past the next zero of J1, where J0/J1 starts
+                        ' again from +infinity, and its branch can be narrower than the 0.5 step:
+                        ' the scan restarts there (the step is added below). Example: for Biot 1,
+                        ' 1.2558, then 3.8318 and the root 4.0795.
+                        Precisione = Zeri_J1(Passo + 1) + 0.0001 - Passofisso
 
                         Passo += 1
                     End If
@@ -310,13 +320,14 @@ Public Class ClsNumeroBiot
             C1 = ValoreErrato
             C2 = ValoreErrato
             Try
-                TrovaRapportoJ(Biot, x, C1, C2)
+                If Not TrovaRapportoJ(Biot, x, C1, C2) Then Return ValoreErrato
             Catch ex As Exception
                 Return ValoreErrato
             End Try
 
-            ' Guarda se i valori sono simili
-            If Math.Abs(C1 - C2) < 0.0001 Then
+            ' Guarda se i valori sono simili. Near some roots (the third at Biot 1) the Single
+            ' Bessel values are too coarse for 0.0001, so a step below 0.000001 ends the walk too.
+            If Math.Abs(C1 - C2) < 0.0001 Or DoPasso < 0.000001 Then
                 ' Salva il risultato e esce
                 Exit Do
             Else

@@ -55,6 +55,19 @@ Public Class CalcoliAvvioTest
     End Sub
 
     <Fact>
+    Public Sub MatriceDeltanDelCilindroConIlBiotInColonna1EIDeltaDalla2()
+        CalcolaTabelle()
+        Dim Righe As Integer = DsCalcoli.Delta_n.Rows.Count
+        C_Cilindro.TrovaMatriceDeltan(1, 1, 3)
+        Dim Nuova = DsCalcoli.Delta_n.Rows(Righe).ItemArray
+        DsCalcoli.Delta_n.Rows.RemoveAt(Righe)
+        Assert.Equal(1, CDbl(Nuova(1)))
+        For n = 0 To 2
+            Assert.Equal({1.2558, 4.0795, 7.1558}(n), CDbl(Nuova(n + 2)), tolerance:=0.001)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub CacheScrittaERiletta()
         CalcolaTabelle()
         ' The README's start runs from the exe's folder, where Main looks for the cache.

@@ -27,6 +27,28 @@ Public Class DatiStrutturaTest
         End Try
     End Sub
 
+    <Fact>
+    Public Sub TempoAlCentroSoloConLaTemperaturaAlCentro()
+        Dim Calcolo As New ClsCalcoloStruttura
+        With Calcolo
+            .TemperaturaIniziale = 20
+            .TemperaturaFinale = 500
+            .ConducibilitaP(False) = 0.12
+            .MassaVolumicaP(False) = 450
+            .CaloreSpecificoP(False) = 2.7
+            .AdduttanzaP(False) = 10
+            .BaseP(False) = 20
+            .AltezzaP(True) = 50
+        End With
+        Assert.True(Calcolo.CalcoloEffettuato)
+        Assert.Equal(Calcolo.ValoreErrato, Calcolo.OreCentroTrave)
+
+        ' θ 0.5, 1/Biot 0.12, L 0.1 m: 0.12·ln 2·0.01 / 9.877e-8 = 8422 s.
+        Calcolo.TemperaturaCentroTrave(True) = 260
+        Assert.Equal(2, Calcolo.OreCentroTrave)
+        Assert.Equal(20, Calcolo.MinutiCentroTrave)
+    End Sub
+
     Private Function Diffusivita(k As Single, mv As Single, cp As Single, dif As Single) As ClsDiffusivita
         Diffusivita = New ClsDiffusivita
         Diffusivita.Conducibilita(False) = k
@@ -64,6 +86,11 @@ Public Class DatiStrutturaTest
         Dim Calcolo = Biot(10, 0.05, 0.5, N)
         Assert.Equal(1, Calcolo.Biot, 0.00001)
         Assert.Equal(1, Calcolo.Inverso_Biot, 0.00001)
+        ' The cylinder's first three roots, as the start-up tables have them.
+        Dim Radici = {1.2558, 4.0795, 7.1558}
+        For i = 0 To 2
+            Assert.Equal(Radici(i), Calcolo.Deltan(i), 0.001)
+        Next
         Assert.Equal(10, Biot(N, 0.05, 0.5, 1).h, 0.0001)
         Assert.Equal(0.05, Biot(10, N, 0.5, 1).L, 0.00001)
         Assert.Equal(0.5, Biot(10, 0.05, N, 1).k, 0.00001)
@@ -75,6 +102,9 @@ Public Class DatiStrutturaTest
         Assert.False(Pochi.CalcoloEffettuato)
         Assert.Equal(N, Pochi.Inverso_Biot)
         Assert.Equal("Errore: Valori assegnati in numero insufficiente", Pochi.DatoErrore)
+        Dim Nullo = Biot(0, 0.05, 0.5, N)
+        Assert.False(Nullo.CalcoloEffettuato)
+        Assert.Equal("Errore: il numero di Biot deve essere maggiore di zero", Nullo.DatoErrore)
     End Sub
 
     <Fact>
@@ -83,6 +113,7 @@ Public Class DatiStrutturaTest
         Sezione.Base(False) = 0.3
         Sezione.Altezza(True) = 0.5
         Assert.Equal(0.15, Sezione.Area, 0.00001)
+        Assert.Equal(15, Sezione.Lrif_cm, 0.001)
 
         Sezione.Diametro(True) = 0.2
         Assert.False(Sezione.CalcoloEffettuato)

@@ -60,9 +60,6 @@ Public Class ClsPaginaStampa
             End Select
 
 
-            _AltezzaIntestazione = value
-
-
             AggiornaDatiFoglio()
         End Set
         Get

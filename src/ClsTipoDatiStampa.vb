@@ -33,11 +33,13 @@ Public Class ClsTipoDatiStampa
         Return CType(Me.MemberwiseClone, ClsTipoDatiStampa)
     End Function
     ''' <summary>
-    ''' This is also a memberwise clone, so the copy shares every reference field with the
-    ''' original.
+    ''' A memberwise clone with its own text and rectangle StringFormat objects, so setting the
+    ''' copy's alignment leaves the original's as it is. Font, pens and brushes are shared.
     ''' </summary>
     Public Function DeepCopy() As ClsTipoDatiStampa
         Dim other As ClsTipoDatiStampa = CType(Me.MemberwiseClone, ClsTipoDatiStampa)
+        other._AllineamentoTesto = New StringFormat(Me._AllineamentoTesto)
+        other._AllineamentoRett = New StringFormat(Me._AllineamentoRett)
         Return other
     End Function
     Private _Testo As String = ""
@@ -81,8 +83,7 @@ Public Class ClsTipoDatiStampa
         End Set
     End Property
     ''' <summary>
-    ''' PosiX and PosiY move only the rectangle origin. The text origin moves only through
-    ''' AggiornaAllineamentoVerticaleTesto.
+    ''' PosiX and PosiY move both the rectangle origin and the text origin.
     ''' </summary>
     Friend Property PosiX() As Integer
         Get
@@ -91,6 +92,7 @@ Public Class ClsTipoDatiStampa
         Set(ByVal value As Integer)
             Me._PosiX = value
             Me._PuntoINRett.X = Me._PosiX
+            Me._PuntoINTesto.X = Me._PosiX
         End Set
     End Property
     Friend Property PosiY() As Integer
@@ -100,6 +102,7 @@ Public Class ClsTipoDatiStampa
         Set(ByVal value As Integer)
             Me._PosiY = value
             Me._PuntoINRett.Y = Me._PosiY
+            Me._PuntoINTesto.Y = Me._PosiY
         End Set
     End Property
     ''' <summary>
@@ -183,13 +186,13 @@ Public Class ClsTipoDatiStampa
     Private Function AggiornaAllineamentoVerticaleTesto() As Boolean
         Select Case Me._AllineamentoVerticale
             Case "Alto", "A"
-                Me._AllineamentoTesto.Alignment = StringAlignment.Near
+                Me._AllineamentoTesto.LineAlignment = StringAlignment.Near
                 Me._AllineamentoRett.LineAlignment = StringAlignment.Near
             Case "Basso", "B"
-                Me._AllineamentoTesto.Alignment = StringAlignment.Far
+                Me._AllineamentoTesto.LineAlignment = StringAlignment.Far
                 Me._AllineamentoRett.LineAlignment = StringAlignment.Far
             Case "Centro", "C"
-                Me._AllineamentoTesto.Alignment = StringAlignment.Center
+                Me._AllineamentoTesto.LineAlignment = StringAlignment.Center
                 Me._AllineamentoRett.LineAlignment = StringAlignment.Center
         End Select
         If Me._PuntoINTesto.Y < Me._PuntoINRett.Y Then
@@ -284,12 +287,12 @@ Public Class ClsTipoDatiStampa
                 e.Graphics.DrawRectangle(Me.PennaRettangolo, RetARett)
                 Return True
             End If
-            ' The fill is painted after the border, over the same rectangle.
-            If Me.DisegnaRettangolo = True Then
-                e.Graphics.DrawRectangle(Me.PennaRettangolo, RetARett)
-            End If
+            ' The fill is painted before the border, so the border stays on top of it.
             If Me.ColoraRettangolo = True Then
                 e.Graphics.FillRectangle(Me.ColoreRettangolo, RetARett)
+            End If
+            If Me.DisegnaRettangolo = True Then
+                e.Graphics.DrawRectangle(Me.PennaRettangolo, RetARett)
             End If
             If Me.Testo <> "" Then
                 ' The text box uses the estimated width and height and the alignment in

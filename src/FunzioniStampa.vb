@@ -202,12 +202,13 @@ Module FunzioniStampa
                 e.Graphics.DrawRectangle(TeSt.PennaRettangolo, PuntainG1)
                 Return True
             End If
-            ' The order is frame, then fill, then text, so the text stays on top of the fill.
-            If TeSt.DisegnaRettangolo = True Then
-                e.Graphics.DrawRectangle(TeSt.PennaRettangolo, PuntainG1)
-            End If
+            ' The order is fill, then frame, then text, so the frame and the text stay on top of
+            ' the fill.
             If TeSt.ColoraRettangolo = True Then
                 e.Graphics.FillRectangle(TeSt.ColoreRettangolo, PuntainG1)
+            End If
+            If TeSt.DisegnaRettangolo = True Then
+                e.Graphics.DrawRectangle(TeSt.PennaRettangolo, PuntainG1)
             End If
             ' In VB, Nothing compares equal to "", so both empty and missing text are skipped.
             If TeSt.Testo <> "" Then
@@ -252,11 +253,11 @@ Module FunzioniStampa
                 e.Graphics.DrawRectangle(TeSt.PennaRettangolo, PuntainG1)
                 Return True
             End If
-            If TeSt.DisegnaRettangolo = True Then
-                e.Graphics.DrawRectangle(TeSt.PennaRettangolo, PuntainG1)
-            End If
             If TeSt.ColoraRettangolo = True Then
                 e.Graphics.FillRectangle(TeSt.ColoreRettangolo, PuntainG1)
+            End If
+            If TeSt.DisegnaRettangolo = True Then
+                e.Graphics.DrawRectangle(TeSt.PennaRettangolo, PuntainG1)
             End If
             If TeSt.Testo <> "" Then
                 e.Graphics.DrawString(TeSt.Testo, TeSt.Font, TeSt.Coloretesto, PuntainF1, Form)

@@ -105,3 +105,91 @@ Public Class StampaPaginazioneTest
     End Sub
 
 End Class
+
+Public Class ElementiStampaTest
+
+    Private Shared Function Disegna(Stampa As Action(Of PrintPageEventArgs)) As Bitmap
+        Dim Immagine As New Bitmap(400, 200)
+        Using Grafica = Graphics.FromImage(Immagine)
+            Grafica.Clear(Color.White)
+            Stampa(New PrintPageEventArgs(Grafica, Rectangle.Empty, Rectangle.Empty, Nothing))
+        End Using
+        Return Immagine
+    End Function
+
+    Private Shared Function Scura(Immagine As Bitmap, x As Integer, y As Integer) As Boolean
+        Return Immagine.GetPixel(x, y).GetBrightness < 0.5
+    End Function
+
+    ''' <summary>
+    ''' The smallest rectangle holding every dark pixel.
+    ''' </summary>
+    Private Shared Function Inchiostro(Immagine As Bitmap) As Rectangle
+        Dim Risultato As Rectangle = Rectangle.Empty
+        For y As Integer = 0 To Immagine.Height - 1
+            For x As Integer = 0 To Immagine.Width - 1
+                If Scura(Immagine, x, y) Then Risultato = If(Risultato.IsEmpty, New Rectangle(x, y, 1, 1), Rectangle.Union(Risultato, New Rectangle(x, y, 1, 1)))
+            Next
+        Next
+        Return Risultato
+    End Function
+
+    Private Shared Function Cella() As ClsTipoDatiStampa
+        Dim Risultato As New ClsTipoDatiStampa With {.TipoDati = "T", .Testo = "12.5", .Coloretesto = Brushes.Black, .PosiX = 200, .PosiY = 100, .Larghezza = 80, .Altezza = 40}
+        Risultato.Font = Risultato.Font9
+        Return Risultato
+    End Function
+
+    <Fact>
+    Public Sub IntestazionePiuAltaDellAreaFiniscePrimaDelFondoPagina()
+        FunzioniStampa.ImpostaDocumentoCampione()
+        Dim Pagina As New ClsPaginaStampa With {.DcS = FunzioniStampa.DocumentoCampione, .AltezzaFondoPagina = 100}
+        Pagina.AltezzaIntestazione = 5000
+
+        Assert.Equal(Pagina.OrigineFondopagina.Y, Pagina.OrigineCorpo.Y)
+        Assert.Equal(0, Pagina.RettangoloCorpo.Height)
+    End Sub
+
+    <Fact>
+    Public Sub CellaConCorniceESfondoMostraLaCornice()
+        Dim Struttura As New FunzioniStampa.TipoDatiStampa With {.PosiX = 100, .PosiY = 50, .Larghezza = 80, .Altezza = 30, .LarghezzaF = 80, .AltezzaF = 30,
+            .DisegnaRettangolo = True, .ColoraRettangolo = True, .PennaRettangolo = Pens.Black, .ColoreRettangolo = Brushes.Bisque}
+        Dim Classe As New ClsTipoDatiStampa With {.PosiX = 100, .PosiY = 50, .Larghezza = 80, .Altezza = 30, .AltezzaF = 30,
+            .DisegnaRettangolo = True, .ColoraRettangolo = True, .PennaRettangolo = Pens.Black, .ColoreRettangolo = Brushes.Bisque}
+
+        For Each Immagine In {Disegna(Sub(e) FunzioniStampa.StampaTestoCor(Struttura, e)), Disegna(Sub(e) FunzioniStampa.C_StampaTestoCor(Classe, e))}
+            ' Left, top, right and bottom edges of the frame.
+            Assert.True(Scura(Immagine, 100, 65) And Scura(Immagine, 140, 50) And Scura(Immagine, 180, 65) And Scura(Immagine, 140, 80))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub TestoDellaCellaNelSuoRiquadroComunqueAllineatoInVerticale()
+        Dim Basso = Cella()
+        Basso.AllineamentoVerticale = "Basso"
+
+        Dim InchiostroCella = Inchiostro(Disegna(Sub(e) Cella().BakStampaTestoCor(e)))
+        Assert.True(New Rectangle(200, 100, 80, 40).Contains(InchiostroCella))
+        ' The vertical alignment leaves the text where it is across the cell.
+        Dim InchiostroBasso = Inchiostro(Disegna(Sub(e) Basso.BakStampaTestoCor(e)))
+        Assert.Equal(InchiostroCella.Left, InchiostroBasso.Left)
+        Assert.Equal(InchiostroCella.Right, InchiostroBasso.Right)
+    End Sub
+
+    <Fact>
+    Public Sub CopiaProfondaAllineataAParteLasciaComeEraLOriginale()
+        Dim Originale = Cella()
+        Originale.AllineamentoVerticale = "Alto"
+        Dim Prima = Disegna(Sub(e) Originale.BakStampaTestoCor(e))
+
+        Originale.DeepCopy().AllineamentoVerticale = "Centro"
+        Dim Dopo = Disegna(Sub(e) Originale.BakStampaTestoCor(e))
+
+        For y As Integer = 0 To Prima.Height - 1
+            For x As Integer = 0 To Prima.Width - 1
+                Assert.Equal(Prima.GetPixel(x, y), Dopo.GetPixel(x, y))
+            Next
+        Next
+    End Sub
+
+End Class

@@ -47,6 +47,7 @@ L0:
     Next
   End Sub
   Private Sub LstTabelleDsCalcoli_Click(sender As Object, e As EventArgs) Handles LstTabelleDsCalcoli.Click, LstTabelleDsCalcoli.SelectedIndexChanged
+    If LstTabelleDsCalcoli.SelectedItem Is Nothing Then Exit Sub
     Dim Tabella As String = LstTabelleDsCalcoli.SelectedItem.ToString
     Try
       GrdTabelle.DataSource = VbAvvio.DsCalcoli.Tables(Tabella)

@@ -24,6 +24,9 @@ Public Class FrmTabelleTest
             Assert.Equal(3, Codici(Griglia).Length)
         Next
 
+        ' A click on the list before any table is chosen shows none.
+        GetType(ListBox).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Finestre.FrmTabelle.LstTabelleDsCalcoli, {EventArgs.Empty})
+        Assert.Null(Finestre.FrmTabelle.GrdTabelle.DataSource)
         Finestre.FrmTabelle.LstTabelleDsCalcoli.SelectedItem = "Coef_A"
         Assert.Same(DsCalcoli.Coef_A, Finestre.FrmTabelle.GrdTabelle.DataSource)
 

@@ -54,6 +54,7 @@ Public Class ClsStampa
                         ' Must come after the page settings are taken over on the line above,
                         ' otherwise that assignment would replace it.
                         .DefaultPageSettings.Landscape = True
+                        RemoveHandler _StampaTabella.PrintPage, AddressOf StampaTabellaDeltan_StampaPagina
                         AddHandler _StampaTabella.PrintPage, AddressOf StampaTabellaDeltan_StampaPagina
                     Case Else
                         DatoErrore = "Nome Tabella errata"
@@ -67,6 +68,7 @@ Public Class ClsStampa
             VbFunzioniGenerali.MostraErrore(ex, ex.StackTrace)
             Return False
         Catch ex As Exception
+            VbFunzioniGenerali.MostraErrore(ex, "Stampa")
             Return False
         End Try
 
@@ -147,7 +149,7 @@ Public Class ClsStampa
     Private Function StampaInizioReport(DatiStampaInizioReport() As FunzioniStampa.TipoDatiStampa, Testo01 As String, _
                                         Testo02 As String, ByRef e As System.Drawing.Printing.PrintPageEventArgs) As Boolean
 
-        Dim FontRG As New Font("Arial", 9, FontStyle.Regular)
+        Dim FontRG As Font = Font9
         Dim AltezzaRiga As Integer = FontRG.Height
         Dim F_AlliniCentrato As System.Drawing.StringAlignment = StringAlignment.Center
         Dim F_AlliniSinistra As System.Drawing.StringAlignment = StringAlignment.Near
@@ -520,8 +522,8 @@ Public Class ClsStampa
         Dim Ab As Integer = Arrivo - Partenza
         Dim RigaAsc(Ab) As Integer
 
-        ' Same row grid as in StampaInizioReport, but spaced by Altezza9 instead of the height of
-        ' the Arial 9 font created there.
+        ' Same row grid as in StampaInizioReport, spaced by Altezza9, the height of the Font9 used
+        ' there.
         For i As Integer = 1 To Ab
             RigaAsc(i) = (Partenza + i - 1) * Altezza9 + Altezza9 * 0.5
         Next

@@ -21,7 +21,7 @@ Public Class ClsStampaCorpoReporter
         Font9I = New Font("Arial", 9, FontStyle.Italic)
         Font10 = New Font("Arial", 10, FontStyle.Regular)
         Font10I = New Font("Arial", 10, FontStyle.Italic)
-        Font10IB = New Font("Arial", 10, FontStyle.Regular)
+        Font10IB = New Font("Arial", 10, FontStyle.Italic Or FontStyle.Bold)
         Font14 = New Font("Arial", 14, FontStyle.Regular)
         Font14I = New Font("Arial", 14, FontStyle.Italic)
         Font14BI = New Font("Arial", 14, FontStyle.Bold Or FontStyle.Italic)

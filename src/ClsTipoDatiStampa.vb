@@ -303,6 +303,9 @@ Public Class ClsTipoDatiStampa
         Catch ex As Exception
             MostraErrore(ex, "Stampa Testo")
             Return False
+        Finally
+            AllineamentoTemp.Dispose()
+            AllineamentoTemp1.Dispose()
         End Try
 
         Return True

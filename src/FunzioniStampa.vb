@@ -220,6 +220,9 @@ Module FunzioniStampa
         Catch ex As Exception
             MostraErrore(ex, "Stampa")
             Return False
+        Finally
+            Form.Dispose()
+            FormCor.Dispose()
         End Try
     End Function
     ''' <summary>
@@ -266,6 +269,9 @@ Module FunzioniStampa
         Catch ex As Exception
             MostraErrore(ex, "Stampa")
             Return False
+        Finally
+            Form.Dispose()
+            FormCor.Dispose()
         End Try
     End Function
 

@@ -129,15 +129,15 @@ Public Class ClsStampaCorpoReporter
                 Dim DriRig As DataGridViewRow = DatiGriglia.Rows(IndiceCor)
                 For Colonna = 0 To NC - 1
 
-                    Dim DataGridCol As DataGridViewCell = DriRig.Cells(Colonna) 'prende la cella corrispondente al nome del ritardo
+                    Dim CellaGriglia As DataGridViewCell = DriRig.Cells(Colonna) 'prende la cella corrispondente al nome del ritardo
 
                     ' For a hidden column the DatiStampa cell is left as it was before.
                     If Dati(Colonna).Visibile = True Then 'stampa solo le colonne visibili
                         Try
                             With DatiStampa(IndiceRiga, Colonna)
                                 'stampa i dati
-                                .Testo = If(DataGridCol.Value Is Nothing, "", DataGridCol.Value.ToString)
-                                .Nome = DataGridCol.ColumnIndex.ToString
+                                .Testo = If(CellaGriglia.Value Is Nothing, "", CellaGriglia.Value.ToString)
+                                .Nome = CellaGriglia.ColumnIndex.ToString
                                 .Font = Font9
                                 .Coloretesto = Brushes.Black
                                 .PennaRettangolo = PennaSottile

@@ -68,7 +68,7 @@ Public Class ClsTipoDatiStampa
     Private _PuntoINRett As Point
 
     ''' <summary>
-    ''' The setter caches the font height and the font Size truncated to Integer. Text width is
+    ''' The setter caches the font height and the font Size rounded to Integer. Text width is
     ''' estimated as Size times the character count, so "12.5" in a 9 point font gives 36.
     ''' </summary>
     Friend Property Font() As Font
@@ -214,27 +214,27 @@ Public Class ClsTipoDatiStampa
     ''' When AltezzaF is nonzero, the height is taken from Altezza.
     ''' </summary>
     Friend Function Dimensioni() As Size
-        Dim DimException As Size
+        Dim dim1 As Size
 
         If AltezzaF = 0 Then
-            DimException.Height = AltezzaRiga()
+            dim1.Height = AltezzaRiga()
         Else
-            DimException.Height = Altezza
+            dim1.Height = Altezza
         End If
-        DimException.Width = Larghezza
-        Return DimException
+        dim1.Width = Larghezza
+        Return dim1
     End Function
 
     Friend Function DimensioniF() As Size
-        Dim DimException As Size
+        Dim dim1 As Size
 
         If AltezzaF = 0 Then
-            DimException.Height = AltezzaRiga()
+            dim1.Height = AltezzaRiga()
         Else
-            DimException.Height = AltezzaF
+            dim1.Height = AltezzaF
         End If
-        DimException.Width = LarghezzaF
-        Return DimException
+        dim1.Width = LarghezzaF
+        Return dim1
     End Function
 
     Private Function _RapportoAltezzaRiga() As Single

@@ -352,7 +352,7 @@ Module FunzioniStampa
                                 .AllineamentoF = StringAlignment.Center
                             Case DataGridViewContentAlignment.BottomLeft, DataGridViewContentAlignment.MiddleLeft, DataGridViewContentAlignment.TopLeft
                                 .AllineamentoF = StringAlignment.Near
-                            Case DataGridViewContentAlignment.BottomRight, DataGridViewContentAlignment.MiddleRight, DataGridViewContentAlignment.MiddleRight
+                            Case DataGridViewContentAlignment.BottomRight, DataGridViewContentAlignment.MiddleRight, DataGridViewContentAlignment.TopRight
                                 .AllineamentoF = StringAlignment.Far
                             ' Every alignment not listed, NotSet included, prints aligned Far
                             ' (right).

@@ -71,7 +71,7 @@ Module VbAvvio
     ''' Starts at the same 101325 Pa as PressioneAtmosfericaP, the standard sea-level value matching
     ''' QuotaCorrente 0.
     ''' </summary>
-    Friend PressioneAtmosfericaCorrente As Single = 101325
+    Friend PressioneAtmosfericaCorrente As Single = PressioneAtmosfericaP
 
 
     <STAThread()>
@@ -363,24 +363,20 @@ Module VbAvvio
             ' whatever folder the process starts in.
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\PuntiDiagramma.xml") Then
             Else
-                Dim DatiMat As String = Application.StartupPath & "\PuntiDiagramma.xml"
-                DsCalcoli.PuntiDiagramma.WriteXml(DatiMat)
+                DsCalcoli.PuntiDiagramma.WriteXml(Application.StartupPath & "\PuntiDiagramma.xml")
             End If
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\Delta_n.xml") Then
             Else
-                Dim DatiMat As String = Application.StartupPath & "\Delta_n.xml"
-                DsCalcoli.Delta_n.WriteXml(DatiMat)
+                DsCalcoli.Delta_n.WriteXml(Application.StartupPath & "\Delta_n.xml")
             End If
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\Coef_A.XML") Then
             Else
-                Dim DatiMat As String = Application.StartupPath & "\Coef_A.XML"
-                DsCalcoli.Coef_A.WriteXml(DatiMat)
+                DsCalcoli.Coef_A.WriteXml(Application.StartupPath & "\Coef_A.XML")
             End If
 
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\PuntiTrasportoTermico.XML") Then
             Else
-                Dim DatiMat As String = Application.StartupPath & "\PuntiTrasportoTermico.XML"
-                DsCalcoli.PuntiTrasportoTermico.WriteXml(DatiMat)
+                DsCalcoli.PuntiTrasportoTermico.WriteXml(Application.StartupPath & "\PuntiTrasportoTermico.XML")
             End If
 
 

@@ -53,7 +53,7 @@ Module VbFunzioni
             Bessel = CType(Bessel1(m, x, 0.000000000001, N0), Single)
         Else
             Dim N_Max As Integer = 100 ' numero funzioni seno
-            Bessel = CType(Bessel_Cos(m, x, N_Max), Single)
+            Bessel = Bessel_Cos(m, x, N_Max)
         End If
 
     End Function
@@ -76,7 +76,6 @@ Module VbFunzioni
 
         Dim ValoreMax As Integer = -1
 
-        Dim Precisione0 As Double = Precisione
         Dim Aus1 As Single
 
         Dim Ym As Double
@@ -126,7 +125,7 @@ Module VbFunzioni
         Try
             ' Terms are added until one falls to Precisione or below. For x = 0 and m > 0 the
             ' first term is already 0, so nothing is added and 0 is returned.
-            Do While Math.Abs(Aus1) > Precisione0
+            Do While Math.Abs(Aus1) > Precisione
                 totale = totale + Aus1
 
                 N_Termini = N_Termini + 1
@@ -169,7 +168,7 @@ Module VbFunzioni
             Loop
         Catch exErr As Exception
             ' -20000 is the same marker that Interpola treats as a missing value.
-            Return -20000
+            Return ValoreErratoP
         End Try
 
         N0 = N_Termini
@@ -229,7 +228,7 @@ Module VbFunzioni
             Reiterazioni = Reiterazioni + 1
 
             ' -20000 marks that no zero was found within 20000 halvings.
-            If Reiterazioni > 20000 Then Return -20000
+            If Reiterazioni > 20000 Then Return ValoreErratoP
         Loop
 
     End Function
@@ -289,22 +288,22 @@ Module VbFunzioni
                               ByVal x_max As Double, ByVal y_min As Double, ByVal y_max As Double) As Boolean
         ' -20000 marks an unknown value. Exactly one of x_cor and y_cor must be unknown and all
         ' four end points known, otherwise False is returned and nothing changes.
-        If x_cor = -20000 And y_cor = -20000 Then
+        If x_cor = ValoreErratoP And y_cor = ValoreErratoP Then
             Return False
-        ElseIf x_cor > -20000 And y_cor > -20000 Then
+        ElseIf x_cor > ValoreErratoP And y_cor > ValoreErratoP Then
             Return False
-        ElseIf x_min = -20000 Or y_min = -20000 Or x_max = -20000 Or y_max = -20000 Then
+        ElseIf x_min = ValoreErratoP Or y_min = ValoreErratoP Or x_max = ValoreErratoP Or y_max = ValoreErratoP Then
             Return False
         End If
 
         Try
 
-            If x_cor = -20000 Then 'Se il punto è da interpolare
+            If x_cor = ValoreErratoP Then 'Se il punto è da interpolare
                 If y_min = y_max Then 'In questo intervallo (y_min, y_max) ci possono essere infiniti valori e quindi nell'interpolazione anche punti da considerare -20000
                     Return False
                 End If
                 x_cor = x_min + ((y_cor - y_min) * (x_max - x_min) / (y_max - y_min))
-            ElseIf y_cor = -20000 Then 'Se il punto è da interpolare
+            ElseIf y_cor = ValoreErratoP Then 'Se il punto è da interpolare
                 If x_min = x_max Then 'In questo intervallo (x_min, x_max) ci possono essere infiniti valori
                     Return False
                 End If

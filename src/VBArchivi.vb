@@ -19,13 +19,13 @@ Module VbArchivi
         ' Each table is loaded in its own Try, so a failure in one leaves the others loaded; rows
         ' added before the failure stay in that table.
         Try
-            Dim CodiceTipoMateriale() As String
+            Dim NomeTipoMateriale() As String
             Dim CodiceTipo() As String
-            Dim Lun, i As Integer
+            Dim i As Integer
             Dim drTipoMat As DataRow
 
             'Carica Tabella Tipo Materiale
-            CodiceTipoMateriale = New String() { _
+            NomeTipoMateriale = New String() { _
                     "Intonaci e malte", _
                     "Calcestruzzi di sabbia e ghiaia", _
                     "Pareti in blocchi cavi di calcestruzzo di sabbia e ghiaia (2000 kg/dm3)", _
@@ -36,13 +36,12 @@ Module VbArchivi
             ' Codes pair with the names above by index; the loop runs over the names, so a shorter
             ' code array stops the loop part-way through.
             CodiceTipo = New String() {"TMINMA", "TMCASG", "TMPCSG", "TMCAAE", "TMPCAE", "TMLEPE", "TMLEPA"}
-            For i = 0 To CodiceTipoMateriale.Count - 1
+            For i = 0 To NomeTipoMateriale.Count - 1
                 ' Nothing clears the table first, so a second call adds every row again.
                 drTipoMat = VbAvvio.dsArchivi.TipoMateriale.NewRow
-                Lun = CodiceTipoMateriale(i).Length
                 With drTipoMat
                     .Item("CodiceTipo") = CodiceTipo(i)
-                    .Item("NomeTipo") = CodiceTipoMateriale(i)
+                    .Item("NomeTipo") = NomeTipoMateriale(i)
                 End With
                 VbAvvio.dsArchivi.TipoMateriale.Rows.Add(drTipoMat)
             Next
@@ -77,10 +76,10 @@ Module VbArchivi
         Try
             Dim CodMateriale() As String
             Dim CodTipoMat() As String
-            Dim Nome() As String
+            Dim CodiceNome() As String
             Dim Lambda() As Single
             Dim MassaVolumica() As Single
-            Dim CalSpec() As Single
+            Dim Permeabilita() As Single
             Dim dr As DataRow
             Dim i As Integer
             Dim MU(), m() As Single
@@ -91,10 +90,10 @@ Module VbArchivi
             ' Must match a CodiceTipo from the material type table, here the
             ' perpendicular-to-grain wood type.
             CodTipoMat = New String() {"TMLEPE", "TMLEPE", "TMLEPE", "TMLEPE"}
-            Nome = New String() {"NLE001", "NLE002", "NLE003", "NLE004"}
+            CodiceNome = New String() {"NLE001", "NLE002", "NLE003", "NLE004"}
             MassaVolumica = New Single() {450, 550, 715, 850}
             Lambda = New Single() {0.12, 0.15, 0.18, 0.22}
-            CalSpec = New Single() {3.13, 3.13, 3.13, 3.13}
+            Permeabilita = New Single() {3.13, 3.13, 3.13, 3.13}
             CalSpecReale = New Single() {2.7, 2.7, 2.4, 2.4}
             m = New Single() {20, 20, 20, 20}
             MU = New Single() {60, 60, 60, 60}
@@ -106,10 +105,10 @@ Module VbArchivi
                 With dr
                     .Item("CodiceMateriale") = CodMateriale(i)
                     .Item("CodiceTipo") = CodTipoMat(i)
-                    .Item("CodiceNome") = Nome(i)
+                    .Item("CodiceNome") = CodiceNome(i)
                     .Item("ConduttivitaUtile") = Lambda(i)
                     .Item("CaloreSpecificoReale") = CalSpecReale(i)
-                    .Item("Permeabilita") = CalSpec(i)
+                    .Item("Permeabilita") = Permeabilita(i)
                     .Item("Massavolumica_20gC") = MassaVolumica(i)
                     .Item("m") = m(i)
                     .Item("mu") = MU(i)
@@ -125,10 +124,10 @@ Module VbArchivi
         Try
             Dim CodMateriale() As String
             Dim CodTipoMat() As String
-            Dim Nome() As String
+            Dim CodiceNome() As String
             Dim Lambda() As Single
             Dim MassaVolumica() As Single
-            Dim CalSpec() As Single
+            Dim Permeabilita() As Single
             Dim dr As DataRow
             Dim i As Integer
             Dim MU() As Single
@@ -139,12 +138,12 @@ Module VbArchivi
             CodMateriale = New String() {"LE0005", "LE0006", "LE0007", "LE0008"}
             CodTipoMat = New String() {"TMLEPA", "TMLEPA", "TMLEPA", "TMLEPA"}
             ' Same species, density and real specific heat per index as the perpendicular block;
-            ' only conductivity, CalSpec, m and mu differ, e.g. Abete 0.12 perpendicular vs 0.18
+            ' only conductivity, Permeabilita, m and mu differ, e.g. Abete 0.12 perpendicular vs 0.18
             ' parallel.
-            Nome = New String() {"NLE001", "NLE002", "NLE003", "NLE004"}
+            CodiceNome = New String() {"NLE001", "NLE002", "NLE003", "NLE004"}
             MassaVolumica = New Single() {450, 550, 715, 850}
             Lambda = New Single() {0.18, 0.22, 0.27, 0.32}
-            CalSpec = New Single() {9.38, 9.38, 9.38, 9.38}
+            Permeabilita = New Single() {9.38, 9.38, 9.38, 9.38}
             CalSpecReale = New Single() {2.7, 2.7, 2.4, 2.4}
             m = New Single() {80, 80, 80, 80}
             MU = New Single() {20, 20, 20, 20}
@@ -154,10 +153,10 @@ Module VbArchivi
                 With dr
                     .Item("CodiceMateriale") = CodMateriale(i)
                     .Item("CodiceTipo") = CodTipoMat(i)
-                    .Item("CodiceNome") = Nome(i)
+                    .Item("CodiceNome") = CodiceNome(i)
                     .Item("ConduttivitaUtile") = Lambda(i)
                     .Item("CaloreSpecificoReale") = CalSpecReale(i)
-                    .Item("Permeabilita") = CalSpec(i)
+                    .Item("Permeabilita") = Permeabilita(i)
                     .Item("Massavolumica_20gC") = MassaVolumica(i)
                     .Item("m") = m(i)
                     .Item("mu") = MU(i)
@@ -236,35 +235,33 @@ Module VbArchivi
 
         'Carica Coefficienti J0 e J1 di Bessel
         Try
-            ' Names are reused from the block above: Biot holds the argument x, Lambda holds J0(x)
-            ' and Coef_A1 holds J1(x).
-            Dim Biot() As Single
-            Dim Lambda() As Single
-            Dim Coef_A1() As Single
+            Dim Coef_X() As Single
+            Dim J0() As Single
+            Dim J1() As Single
             Dim i As Integer
             Dim dr As DataRow
 
             ' Step is 0.1 up to 2.4, then 0.2 up to 3.2, so points are not evenly spaced; e.g. x =
             ' 1 gives J0 0.7652 and J1 0.44.
-            Biot = New Single() _
+            Coef_X = New Single() _
                                 {0, 0.1, 0.2, 0.3, 0.4, 0.5, 0.6, 0.7, 0.8, 0.9, 1, 1.1, 1.2, 1.3, 1.4, _
                                  1.5, 1.6, 1.7, 1.8, 1.9, 2, 2.1, 2.2, 2.3, 2.4, 2.6, 2.8, 3, 3.2}
-            Lambda = New Single() _
+            J0 = New Single() _
                         {1, 0.9975, 0.99, 0.9776, 0.9604, 0.9385, 0.912, 0.8812, 0.8463, 0.8075, 0.7652, _
                         0.7196, 0.6711, 0.6201, 0.5669, 0.5118, 0.4554, 0.398, 0.34, 0.2818, 0.2239, _
                         0.1666, 0.1104, 0.0555, 0.0025, -0.0968, -0.185, -0.2607, -0.3202}
-            Coef_A1 = New Single() _
+            J1 = New Single() _
                         {0, 0.0499, 0.0995, 0.1483, 0.196, 0.2423, 0.2867, 0.329, 0.3688, 0.4059, _
                          0.44, 0.4709, 0.4983, 0.522, 0.5419, 0.5579, 0.5699, 0.5778, 0.5815, 0.5812, _
                          0.5767, 0.5683, 0.556, 0.5399, 0.5202, 0.4708, 0.4097, 0.3391, 0.2613}
             ' The loop runs over the argument array, so the J0 and J1 arrays need at least as many
             ' entries, 29 here.
-            For i = 0 To Biot.Count - 1
+            For i = 0 To Coef_X.Count - 1
                 dr = VbAvvio.dsArchivi.FunzionediBesseL.NewRow
                 With dr
-                    .Item("Coef_X") = Biot(i)
-                    .Item("J0") = Lambda(i)
-                    .Item("J1") = Coef_A1(i)
+                    .Item("Coef_X") = Coef_X(i)
+                    .Item("J0") = J0(i)
+                    .Item("J1") = J1(i)
                 End With
                 VbAvvio.dsArchivi.FunzionediBesseL.Rows.Add(dr)
             Next

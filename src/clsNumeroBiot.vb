@@ -166,7 +166,6 @@ Public Class ClsNumeroBiot
         Biot = Math.Round(_Biot, 5)
 
 #Region "Verifica quanti dati sono stati forniti"
-        Dim NumVal As Integer = NumeroDatiForniti()
         ' Four inputs would overdetermine the relation and fewer would leave two unknowns, so only
         ' exactly three pass.
         If NumeroDatiForniti() > 3 Then
@@ -257,9 +256,9 @@ Public Class ClsNumeroBiot
 #Region "Verifica condizione limite"
 
         Dim Val As Single
-        ' Precisione holds the x being scanned: it starts just past the zero of J1 at 0, as it
+        ' x is the point being scanned: it starts just past the zero of J1 at 0, as it
         ' restarts past the next zero after each root, and moves 0.5 per pass.
-        Dim Precisione As Single = 0.0001
+        Dim x As Single = 0.0001
         Dim Passofisso As Single = 0.5
         Dim Passo = 0
 
@@ -270,13 +269,13 @@ Public Class ClsNumeroBiot
                 C2 = ValoreErrato
 
                 ' Raggiunge il prossimo valore
-                If TrovaRapportoJ(Biot, Precisione, C1, C2) Then
+                If TrovaRapportoJ(Biot, x, C1, C2) Then
 
                     ' Guarda se siamo sotto la condizione limite
                     If C2 < C1 Then
 
                         ' TRova vlaore con precisione
-                        Val = TrovaValoreDeltan(Biot, Precisione)
+                        Val = TrovaValoreDeltan(Biot, x)
                         ' Arrotonda il valore
                         Deltan(Passo) = Val
 
@@ -284,7 +283,7 @@ Public Class ClsNumeroBiot
                         ' again from +infinity, and its branch can be narrower than the 0.5 step:
                         ' the scan restarts there (the step is added below). Example: for Biot 1,
                         ' 1.2558, then 3.8318 and the root 4.0795.
-                        Precisione = Zeri_J1(Passo + 1) + 0.0001 - Passofisso
+                        x = Zeri_J1(Passo + 1) + 0.0001 - Passofisso
 
                         Passo += 1
                     End If
@@ -295,8 +294,8 @@ Public Class ClsNumeroBiot
                 Return
             End Try
 
-            ' Aumenta di 0.5 precisione
-            Precisione += Passofisso
+            ' Aumenta di 0.5 x
+            x += Passofisso
             '' Cicla valori presenti in Deltan
         Loop While Passo < Deltan.Count
 
@@ -397,7 +396,7 @@ Public Class ClsNumeroBiot
         Dim x, Step1 As Single
         Dim conta As Integer
         Dim Pre As Single
-        Dim J1, J2 As Single
+        Dim J1, J1Prec As Single
         x = 0
         Step1 = 0.5
         conta = 0
@@ -405,7 +404,7 @@ Public Class ClsNumeroBiot
         Zeri_J1(0) = 0
         'Trova valore iniziale
         x += Step1
-        J2 = Bessel(1, x, 0.000000000001, 0)
+        J1Prec = Bessel(1, x, 0.000000000001, 0)
         Pre = 0.00001
         Do
             x += Step1
@@ -430,13 +429,13 @@ Public Class ClsNumeroBiot
                     x = Math.Round(x, 1) + Step1
                     J1 = Bessel(1, x, 0.0001, 0)
                 End If
-            ElseIf (J1 * J2) < 0 Then
+            ElseIf (J1 * J1Prec) < 0 Then
                 x -= Step1
                 Step1 /= 2
                 J1 = Bessel(1, x, 0.0001, 0)
             End If
-            ' J2 keeps the previous sample so the sign comparison spans one step.
-            J2 = J1
+            ' J1Prec keeps the previous sample so the sign comparison spans one step.
+            J1Prec = J1
         Loop
 
     End Sub

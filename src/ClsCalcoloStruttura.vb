@@ -12,7 +12,7 @@ Public Class ClsCalcoloStruttura
     ''' <summary>
     ''' Marks an unassigned input or result. Any value at or below it is treated as missing.
     ''' </summary>
-    Public ValoreErrato As Integer = -20000
+    Public ValoreErrato As Integer = ValoreErratoP
     Public TracciaBreve As String = "Trasformazione di prova "
     Public SpessoreLinea As Short = 2
     Friend DatoErrore_Routine As String = "Calcolo Trasformazione"
@@ -55,7 +55,7 @@ Public Class ClsCalcoloStruttura
     Private _ColoreLinea As Integer = Color.Blue.ToArgb()
     Private _ColorePunto As Integer = Color.Blue.ToArgb()
     Friend PotBat As Single = ValoreErrato
-    Private _PressAtm As Single = 101325
+    Private _PressAtm As Single = PressioneAtmosfericaP
     Sub New()
 
         Try
@@ -308,7 +308,6 @@ Public Class ClsCalcoloStruttura
         End Get
     End Property
     Friend Overridable Function CalcolaStruttura() As Boolean
-        Dim Result As Boolean = False
         ' Clears the previous errors, the times and all three helpers' results, so a failed run
         ' leaves no stale values.
         DsCalcoli.DatoErrore.Clear()
@@ -369,10 +368,8 @@ Public Class ClsCalcoloStruttura
             ' qui ho il numero di biot e le correzioni dell'angolo estremo
             TempoPerTemperaturaCentroTavola()
 
-            Dim BB = C_NumeroBiot.Biot
             Dim R1_Lunghezza As Single = C_Struttura.L_Rif ''lunghezza di riferimento della trave
             Me.Adduttanza = _Adduttanza
-            Dim Coef_A1 As Single = C_NumeroBiot.Coef_A1
 
             '------il seguente è un ciclo While che si esegue solo
             '        su una singola temperatura finale e termina quando la 
@@ -387,7 +384,7 @@ Public Class ClsCalcoloStruttura
 
                 ' Fourier number alpha t / L^2. For example, 1e-6 m2/s for 3600 s on L = 0.1 m
                 ' gives 0.36.
-                Dim zz1 As Double = passatempo * C_Diffusivita.dif / R1_Lunghezza ^ 2
+                Dim Fo As Double = passatempo * C_Diffusivita.dif / R1_Lunghezza ^ 2
                 For I1 = 0 To NumeroPuntiTemp
                     Dim NewTemp As Single = ValoreErrato
                     Dim PosAdim As Single = I1 / NumeroPuntiTemp
@@ -396,10 +393,9 @@ Public Class ClsCalcoloStruttura
                     For I = 0 To C_NumeroBiot.Deltan.Count - 1    ''primo Elemento Dimensionale di Delta_n
                         Dim Delta_n As Single = C_NumeroBiot.Deltan(I)
                         Dim PrimoBessel As Single = Bessel(0, Delta_n * xx, 0.00001, 0)
-                        Dim Appo1 As Single = C_NumeroBiot.A(I)
                         ' Each term is A(I) * Bessel(delta x) * e^(-delta^2 * Fo), summed over
                         ' every Deltan root that C_NumeroBiot provides.
-                        Somma = Somma + Appo1 * PrimoBessel * E ^ (-Delta_n ^ 2 * zz1)
+                        Somma = Somma + C_NumeroBiot.A(I) * PrimoBessel * E ^ (-Delta_n ^ 2 * Fo)
                     Next
                     ' Somma is the dimensionless temperature (T - Tfin)/(Tin - Tfin). For example,
                     ' Tin 20, Tfin 500 and Somma 0.5 give 500 - 0.5 * 480 = 260.
@@ -416,8 +412,7 @@ Public Class ClsCalcoloStruttura
                 ' at 0 and the step integral.
                 If passatempo = PassoTempo * 20 And PassoTempo < 7200 Then PassoTempo = PassoTempo * 2
                 passatempo += PassoTempo
-                Dim Str As String = "Temperatura  =  " & NewTempFin.ToString
-                MsgBar(Str, 0)
+                MsgBar("Temperatura  =  " & NewTempFin.ToString, 0)
             Loop While NewTempFin < Temp_fin And NewTempFin > -150 And passatempo < 540000
             ' The last step is taken back, to the instant whose temperature met the exit test. The
             ' Single is rounded into an Int32 number of seconds.

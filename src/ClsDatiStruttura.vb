@@ -10,7 +10,7 @@ Public Class ClsDatiStruttura
     ''' Sentinel for "not assigned". Any value above it, including zero and negatives, counts as
     ''' given. It must stay declared before the fields below, because their initializers read it.
     ''' </summary>
-    Friend ValoreErrato As Integer = -20000
+    Friend ValoreErrato As Integer = ValoreErratoP
 
     Private _DatoErrore As String = "Dati Trave: "
     Private _DatoErrore_Routine As String = "DAAM"
@@ -186,13 +186,10 @@ Public Class ClsDatiStruttura
     End Sub
 
     Private Function LunghezzaRiferimento_Cerchio() As Single
-        Dim lunghezzarif As Single
         ' The radius is returned only once the beam length is assigned; otherwise the sentinel is
         ' returned.
         If _Lt = ValoreErrato Then Return ValoreErrato
-        lunghezzarif = (_d / 2)
-
-        Return lunghezzarif
+        Return _d / 2
 
     End Function
 

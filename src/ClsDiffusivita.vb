@@ -6,7 +6,7 @@ Public Class ClsDiffusivita
 
     Friend DatoErrore As String = ""
     Friend CalcoloEffettuato As Boolean = False
-    Friend ValoreErrato As Integer = -20000
+    Friend ValoreErrato As Integer = ValoreErratoP
 
     Private _DatoErrore As String = "Dati Ambiente: "
     Private _DatoErrore_Routine As String = "DAAM"
@@ -78,8 +78,6 @@ Public Class ClsDiffusivita
         k = Math.Round(_k, 5)
         mv = Math.Round(_mv, 5)
         dif = Math.Round(_dif, 5)
-
-        Dim NumDati As Integer = NumeroDatiForniti()
 
         If NumeroDatiForniti() > 3 Then
             DatoErrore = "Errore: Non si posson assegnare  più di due valori"

@@ -20,7 +20,6 @@ Public Class FrmTabelle
     ' After ShowError, Resume Next continues with the following statement, so the remaining
     ' binding steps still run.
     On Error GoTo L0
-    Dim Font As New Font("Microsoft Sans Serif", 8.0, FontStyle.Regular)
     CmbTipoStruttura.ValueMember = "CodiceTipo"
     CmbTipoStruttura.DisplayMember = "NomeTipo"
     CmbTipoStruttura.DataSource = DvStrutture
@@ -58,19 +57,19 @@ L0:
   End Sub
 
   Private Sub CmdCalcola_Click(sender As Object, e As EventArgs)
-    Dim Biot_min, NumeroDelta As Single
-    Dim intervallo_biot As Single = 0.01
+    Dim Biot_max, NumeroDelta As Single
+    Dim Biot_min As Single = 0.01
     Dim Stringa As String
     Dim Contatore As Int16
 
     If GrpTabelle.SelectedIndex = 0 Then
       VbAvvio.DsCalcoli.Delta_n.Clear()
-      Biot_min = CSng(NudBiotMax.Value)
+      Biot_max = CSng(NudBiotMax.Value)
       NumeroDelta = CSng(NudNumeroMaxDelta.Value)
       Stringa = "Trova Deltan"
       Contatore = 0
       Call MsgBarra(Stringa, Contatore, Me)
-      C_Sfera.TrovaMatriceDeltan(intervallo_biot, Biot_min, CInt(NumeroDelta))
+      C_Sfera.TrovaMatriceDeltan(Biot_min, Biot_max, CInt(NumeroDelta))
       C_Sfera.TrovaMatriceAn()
       Stringa = ""
       Contatore = 0

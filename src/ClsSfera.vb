@@ -6,7 +6,7 @@ Public Class ClsSfera
     ''' -20000 marks a missing or failed value throughout the class. Tests use "&lt;= -20000", so
     ''' any lower value counts the same.
     ''' </summary>
-    Friend ValoreErrato As Integer = -20000
+    Friend ValoreErrato As Integer = ValoreErratoP
 
     Private _DatoErrore As String = "Dati Sfera: "
     Private _DatoErrore_Routine As String = "DASF"

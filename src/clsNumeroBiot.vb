@@ -10,7 +10,7 @@ Public Class ClsNumeroBiot
     ''' Sentinel for "not given": a value counts as supplied only when it is strictly greater than
     ''' this, so inputs at or below -20000 are treated as missing.
     ''' </summary>
-    Friend ValoreErrato As Integer = -20000
+    Friend ValoreErrato As Integer = ValoreErratoP
 
 #Region "Variabili che devono avere GETTER e SETTER"
 

@@ -1,7 +1,6 @@
 Public Class ClsCilindro
     Private _CodiceTipo As String = "CI"
     Private Const NessunaSoluzione As Single = ValoreErratoP
-    Private Const Euler As Double = Math.E
 
     ' Punti per il diagramma
     Friend PuntiBaseX() As Integer = {0, 4, 30, 150, 350}
@@ -42,10 +41,8 @@ Public Class ClsCilindro
     ''' Trova_A reads the Delta_n table, so TrovaDelta must run before this.
     ''' </summary>
     Friend Sub CalcolaValorimatrici()
-        Dim Prova As Double = MX_in(1)
-
         Trova_A()
-        TrovaValori_Bessel(CInt(20), CInt(21))
+        TrovaValori_Bessel(20, 21)
 
     End Sub
 
@@ -63,16 +60,13 @@ Public Class ClsCilindro
         Dim Biot As Single = Biot_min ' se è zero non va
 
         While True
-            Dim a As Double = 0
             Dim Riga As Data.DataRow
             Dim Delta_n As Single
             Dim Int As Integer = 0
-            Dim PrecDelta As Double = MX_in(Int)
 
-            Dim Max As Single = CSng(NumeroDelta)
+            Dim Max As Single = NumeroDelta
 
             Riga = DsCalcoli.Delta_n.NewDelta_nRow
-            Dim inco As Integer = 1
 
             Riga(0) = _CodiceTipo
             Riga(1) = Biot
@@ -168,7 +162,7 @@ Public Class ClsCilindro
                 If IsDBNull(Riga(Int)) Then
                     Exit Do
                 End If
-                Dim Risultato As Single = CSng(0)
+                Dim Risultato As Single = 0
                 Dim Detlta_n As Single = CSng(Riga(Int))
                 ' Exit For leaves the loop over rows: the current Coef_A row is not added, and
                 ' later Biot rows get no coefficients.
@@ -276,23 +270,21 @@ Public Class ClsCilindro
     ''' TrovaPuntiDiagramma must run first.
     ''' </summary>
     Friend Sub TrovaPuntiIntersezioneAsseX()
-        Dim Conteggio As Integer
         Dim Biot As Single
         Dim TetaA As Single
         Dim Fo2 As Single
         Dim Delta As Single
-        Dim BiotMin As Single = 0.001
+        Dim TetaMin As Single = 0.001
         Dim Riga As Data.DataRow
         Dim InvBiot As Single
 
-        Conteggio = 0
         For Each Riga In DsCalcoli.PuntiDiagramma.Select("CodiceTipo ='" & _CodiceTipo & "'")
             InvBiot = CSng(Riga("InvBiot"))
 
             Biot = CSng(Riga("Biot"))
 
-            Delta = -20000
-            Fo2 = -20000
+            Delta = NessunaSoluzione
+            Fo2 = NessunaSoluzione
             Dim Fo1 As Single = 0
 
             ' Example: a null F1 means the ratio at Fo = 4 is already at or below 0.001. The scan
@@ -320,7 +312,6 @@ Public Class ClsCilindro
             End If
 
             Fo1 += Delta
-            Dim InT1 As Single = -20000
 
             Dim Conteggio1 As Integer = 0
             Do
@@ -330,13 +321,12 @@ Public Class ClsCilindro
                 If TetaA < 0 Then
                     Exit Do
                 End If
-                If Math.Abs(TetaA - BiotMin) < 0.0000001 Then
+                If Math.Abs(TetaA - TetaMin) < 0.0000001 Then
                     Riga("FoFin") = Fo2
                     Riga("TetaFin") = TetaA
-                    InT1 = TetaA
                     Exit Do
 
-                ElseIf TetaA < BiotMin Then
+                ElseIf TetaA < TetaMin Then
                     Fo2 -= Delta
                     Delta /= 2
                 End If
@@ -354,9 +344,7 @@ Public Class ClsCilindro
 
             Loop
 
-            Conteggio += 1
-            Dim Prova As String = Biot.ToString
-            MsgBarra(Prova, 1, FrmDiagramma_Pelviza)
+            MsgBarra(Biot.ToString, 1, FrmDiagramma_Pelviza)
         Next
 
 
@@ -372,34 +360,31 @@ Public Class ClsCilindro
 
         Prec = MX_in(Indice)
         Dim Succ As Single = MX_in(Indice + 1)
-        Dim Imprecisione As Single
+        Dim EstremoInf As Single
         ' The lower end starts 0.00001 above the bracket start, so the start itself is never
         ' evaluated. For Indice 0 that start is x = 0, where J1(0) = 0 would leave J0/J1
         ' undefined.
-        Imprecisione = Prec + 0.00001
+        EstremoInf = Prec + 0.00001
 
-        Dim Precedente As Double = -20000
-        Dim Delta As Single
-        Delta = CSng(Math.Round((Succ - Prec) / 2, 1))
 
 
         Dim Increm As Integer = 0
         ' Bisection continues while the bracket is wider than 0.000005, returning early once the
         ' two ratios agree within 0.00001.
-        While Succ - Imprecisione > 0.000005
-            Dim DeltaA As Double = (Succ + Imprecisione) / 2
-            Dim RapporJx As Single = -20000
-            Dim RapporJx1 As Single = -20000
+        While Succ - EstremoInf > 0.000005
+            Dim DeltaA As Double = (Succ + EstremoInf) / 2
+            Dim RapporJx As Single = NessunaSoluzione
+            Dim RapporJx1 As Single = NessunaSoluzione
             Try
                 TrovaRapportoJ(Biot, CSng(DeltaA), RapporJx, RapporJx1)
             Catch ex As Exception
-                Return -20000
+                Return NessunaSoluzione
             End Try
 
             If Math.Abs(RapporJx - RapporJx1) < 0.00001 Then
                 Return DeltaA
             ElseIf RapporJx1 < RapporJx Then
-                Imprecisione = CSng(DeltaA)
+                EstremoInf = CSng(DeltaA)
             Else
                 Succ = CSng(DeltaA)
 
@@ -407,33 +392,31 @@ Public Class ClsCilindro
 
             Increm += 1
             If Increm >= 1000 Then
-                Return -20000
+                Return NessunaSoluzione
             End If
 
         End While
         ' After bisection, each ratio is replaced by the straight line through its values at the
         ' two bracket ends. The crossing of those two lines is returned, which refines the result
         ' beyond the bracket width.
-        Dim ProSinistra As Double = -20000
-        Dim ProDestra As Double = -20000
+        Dim ProSinistra As Double = NessunaSoluzione
+        Dim ProDestra As Double = NessunaSoluzione
 
-        TrovaRapportoJ(Biot, Imprecisione, ProSinistra, ProDestra)
-        Dim Prova As Double
+        TrovaRapportoJ(Biot, EstremoInf, ProSinistra, ProDestra)
 
-        Dim ProSx As Double = -20000
-        Dim ProDx As Double = -20000
+        Dim ProSx As Double = NessunaSoluzione
+        Dim ProDx As Double = NessunaSoluzione
         TrovaRapportoJ(Biot, Succ, ProSx, ProDx)
-        Dim Pendenza As Double = (ProSx - ProSinistra) / (Succ - Imprecisione)
+        Dim Pendenza As Double = (ProSx - ProSinistra) / (Succ - EstremoInf)
         Dim Intesezione As Double = ProSx - Pendenza * Succ
 
-        Dim PendenzaA As Double = (ProDx - ProDestra) / (Succ - Imprecisione)
+        Dim PendenzaA As Double = (ProDx - ProDestra) / (Succ - EstremoInf)
         Dim IntesezioneA As Double = ProDx - PendenzaA * Succ
 
 
         ' Example: on a bracket from 1 to 2, J0/J1 runs from 0.6 to 0.4 and x/Biot from 0.45 to
         ' 0.55. The lines are 0.8 - 0.2x and 0.35 + 0.1x, so the result is 0.45 / 0.3 = 1.5.
-        Prova = (IntesezioneA - Intesezione) / (Pendenza - PendenzaA)
-        Return Prova
+        Return (IntesezioneA - Intesezione) / (Pendenza - PendenzaA)
 
 
     End Function
@@ -447,11 +430,10 @@ Public Class ClsCilindro
         Dim Biot As Single = Biot_min ' se è zero non va
 
         While True
-            Dim a As Single = 0
 
             Dim Delta_n As Single
             Dim Int As Integer = 0
-            Dim Max As Single = CSng(NumeroDelta)
+            Dim Max As Single = NumeroDelta
 
             Dim RigaD As Data.DataRow = DsCalcoli.Delta_n.NewDelta_nRow
             Dim ConteggioDecimali As Integer = 1 ' 1
@@ -517,8 +499,8 @@ Public Class ClsCilindro
     Private Function TrovaRapportoJ(ByVal Biot As Single, ByVal x As Single, ByRef L1 As Single, ByRef L2 As Single, Optional ByVal Precisione As Single = 0.00001) As Boolean
 
         Dim BesselX, BesselY As Single
-        BesselX = -20000
-        BesselY = -20000
+        BesselX = NessunaSoluzione
+        BesselY = NessunaSoluzione
         Try
             BesselX = Bessel(0, x, 0.000000000001)
             BesselY = Bessel(1, x, 0.000000000001)
@@ -662,7 +644,7 @@ Public Class ClsCilindro
     End Sub
 
     ''' <summary>
-    ''' Centre temperature ratio: the sum of A_n·J0(0)·Euler^-(δ_n²Fo) over at most seven
+    ''' Centre temperature ratio: the sum of A_n·J0(0)·e^-(δ_n²Fo) over at most seven
     ''' eigenvalues, capped at 1. Fo = 0 returns 1 without computing, and an error is reported and
     ''' gives 0.
     ''' </summary>
@@ -670,13 +652,11 @@ Public Class ClsCilindro
         If Fo = 0 Then
             Return 1
         End If
-        Dim Risultato As Single
-
         ' All eight slots start as NessunaSoluzione. TrovaDeltaPerBiot fills at most indices 0 to
         ' 6, so the last slot always keeps the marker and ends the sum loop.
         Dim Mdelta(7), M_A(7) As Single
-        Dim Bessel0, Bessel1, Coef1, Coef2, Somma1, Somma2 As Single
-        ' At radial position zero J0(0) = 1, so each term reduces to A_n·Euler^-(δ_n²Fo) and the
+        Dim Bessel0, Coef1, Coef2 As Single
+        ' At radial position zero J0(0) = 1, so each term reduces to A_n·e^-(δ_n²Fo) and the
         ' result is the centre value.
         Const Argomento As Single = 0
 
@@ -693,10 +673,6 @@ Public Class ClsCilindro
                 Return NessunaSoluzione
             End If
 
-            Dim Rapporto As Single = 0
-            Dim NumeroDelta As Integer = 60
-            Dim Fo2 As Single = Fo
-            Dim T As Single = NessunaSoluzione
             Dim Somma As Single = 0
 
             For n = 0 To Mdelta.Count - 1
@@ -706,7 +682,7 @@ Public Class ClsCilindro
                 Coef1 = Mdelta(n)
                 Bessel0 = Bessel(0, Coef1 * Argomento, 0.00001)
                 Coef2 = M_A(n)
-                Somma += Coef2 * Bessel0 * Euler ^ -(Coef1 ^ 2 * Fo2)
+                Somma += Coef2 * Bessel0 * Math.E ^ -(Coef1 ^ 2 * Fo)
             Next
 
             ' A truncated series can exceed 1 at small Fo; the cap keeps the value inside the
@@ -778,7 +754,6 @@ Public Class ClsCilindro
             Return NessunaSoluzione
         End If
         Dim Mdelta(NumeroDelta) As Double
-        Dim Risultato As Single = NessunaSoluzione
 
 
         TrovaMDelta_n(Mdelta, _Biot)
@@ -886,7 +861,7 @@ Public Class ClsCilindro
     ''' </summary>
     Friend Sub TrovaPuntiTrasportoTermico_Biot(ByRef _Biot As Single, Optional ByVal Corrente As Boolean = False) 'Corrente False
 
-        Dim BiennePrec, Bienne, risultato As Single
+        Dim BiennePrec, Bienne As Single
 
 
         Dim Conteggio2, VariBiennein As Single
@@ -1043,7 +1018,7 @@ Public Class ClsCilindro
     End Sub
 
     ''' <summary>
-    ''' Fraction of heat exchanged: Q/Q0 = 1 - sum of 4Bi²/(δ²(δ²+Bi²))·Euler^-(δ²Fo) over every
+    ''' Fraction of heat exchanged: Q/Q0 = 1 - sum of 4Bi²/(δ²(δ²+Bi²))·e^-(δ²Fo) over every
     ''' entry of m_Delta. NumeroDelta does not limit the sum. Every entry must be a nonzero
     ''' eigenvalue, because δ = 0 divides by zero. Only the full series sums to 1 at Fo = 0, so a
     ''' truncated one leaves Q slightly off 0 there.
@@ -1054,12 +1029,11 @@ Public Class ClsCilindro
         Dim Risultato As Single
 
         Dim Delta As Double
-        Dim Somma As Double
         Dim Coef_A As Double
         For k As Integer = 0 To m_Delta.Count - 1
             Delta = m_Delta(k)
             Coef_A = 4 * Biot ^ 2 / (Delta ^ 2 * (Delta ^ 2 + Biot ^ 2))
-            Risultato += Coef_A * Euler ^ -(Delta ^ 2 * Fo)
+            Risultato += Coef_A * Math.E ^ -(Delta ^ 2 * Fo)
         Next
         Return (1 - Risultato)
     End Function
@@ -1108,10 +1082,10 @@ Public Class ClsCilindro
     ''' <summary>
     ''' With "Bi", 17 eigenvalues are solved, not interpolated, for each Bi²Fo value BiPrec and each
     ''' Biot in BienneInX, and Fo = BiPrec / Bi². Otherwise only the first term is used, Q = 1 -
-    ''' 2·A1·J1(δ1)/δ1·Euler^-(δ1²Fo), and column 4 holds Bi²Fo.
+    ''' 2·A1·J1(δ1)/δ1·e^-(δ1²Fo), and column 4 holds Bi²Fo.
     ''' </summary>
     Friend Sub BakTrovaPuntiTrasportoTermico(ByVal TipoCalcolo As String)
-        Dim BiPrec, Bi As Single
+        Dim BiPrec As Single
 
 
         If TipoCalcolo = "Bi" Then
@@ -1196,7 +1170,7 @@ Public Class ClsCilindro
                 For Each Fonum As Single In BiennePunto
 
                     Dim Q As Double = 0
-                    Dim Coef As Double = N1 * Euler ^ -(bb ^ 2 * Fonum)
+                    Dim Coef As Double = N1 * Math.E ^ -(bb ^ 2 * Fonum)
                     Q = 1 - 2 * Coef * JY / bb
 
                     Dim Riga As Data.DataRow = DsCalcoli.PuntiTrasportoTermico.NewRow
@@ -1236,7 +1210,7 @@ Public Class ClsCilindro
 
     ''' <summary>
     ''' For Bi &lt; 50 and Fo ≥ 0.35 only the first term is used; otherwise three terms of N1·(1 -
-    ''' Euler^-(δ²Fo)) are summed. N1 = 4J1²/(δ²(J0²+J1²)) equals TrovaQ_Bi's 4Bi²/(δ²(δ²+Bi²))
+    ''' e^-(δ²Fo)) are summed. N1 = 4J1²/(δ²(J0²+J1²)) equals TrovaQ_Bi's 4Bi²/(δ²(δ²+Bi²))
     ''' whenever δ·J1(δ) = Bi·J0(δ).
     ''' </summary>
     Private Function BakTrovaQ_cor(ByRef Biot As Single, ByRef Fo As Single, ByRef NumeroDelta As Integer) As Single
@@ -1247,7 +1221,7 @@ Public Class ClsCilindro
             JX = Bessel(0, dd, 0.000000000001)
             JY = Bessel(1, dd, 0.000000000001)
             Dim N1 As Double = 2 / dd * JY / ((JY ^ 2 + JX ^ 2))
-            Dim Coef As Double = N1 * Euler ^ -(dd ^ 2 * Fo)
+            Dim Coef As Double = N1 * Math.E ^ -(dd ^ 2 * Fo)
             Dim Q As Double = 1 - 2 * Coef * JY / dd
             Return Q
         End If
@@ -1262,7 +1236,7 @@ Public Class ClsCilindro
             JX = Bessel(0, dELTA, 0.000000000001)
             JY = Bessel(1, dELTA, 0.000000000001)
             Dim N1 As Double = 4 / dELTA ^ 2 * (JY ^ 2 / (JY ^ 2 + JX ^ 2))
-            Somma += (1 - Euler ^ (-dELTA ^ 2 * Fo)) * N1
+            Somma += (1 - Math.E ^ (-dELTA ^ 2 * Fo)) * N1
             Q2(Int) = dELTA
             t_delta(Int) = N1
             Int += 1
@@ -1312,9 +1286,8 @@ Public Class ClsCilindro
     ''' One-term position ratio: θ(x)/θ0 = J0(δ1·X_L).
     ''' </summary>
     Friend Function TrovaTeta_XL(ByVal Biot As Single, ByRef X_L As Single) As Single
-        Dim Bi As Double = CDbl(Biot)
         'Se supera i 40er tendente a 1
-        Dim Delta0 As Single = CSng(TrovaValoreDeltan(CSng(Bi), 0))
+        Dim Delta0 As Single = CSng(TrovaValoreDeltan(Biot, 0))
         Return Bessel(0, Delta0 * X_L, 0.000000000001)
 
     End Function
@@ -1365,7 +1338,6 @@ Public Class ClsCilindro
     ''' </summary>
     Private Function TrovaMDelta_n(ByRef Delta() As Double, ByVal _Biot As Single) As Boolean
         Dim Vista As New DataView(DsCalcoli.Delta_n)
-        Dim Parziale As String = ""
         ' This filter is written as 'CI' rather than using _CodiceTipo; the two must agree, or no
         ' row is found.
         Vista.RowFilter = "CodiceTipo = 'CI'"
@@ -1396,15 +1368,15 @@ Public Class ClsCilindro
             Dim Riga2 As Data.DataRowView = a3(0)
 
             For Int As Integer = 0 To Delta.Count - 1
-                Delta_Suc = Riga1.Item(Int + 2)
-                Delta_Prec = Riga2.Item(Int + 2)
-                Biot_Suc = Riga1.Item("Biot")
-                Biot_Prec = Riga2.Item("Biot")
+                Delta_Prec = Riga1.Item(Int + 2)
+                Delta_Suc = Riga2.Item(Int + 2)
+                Biot_Prec = Riga1.Item("Biot")
+                Biot_Suc = Riga2.Item("Biot")
 
                 Dim risu As Double = NessunaSoluzione
 
 
-                Interpola(_Biot, risu, Biot_Suc, Biot_Prec, Delta_Suc, Delta_Prec)
+                Interpola(_Biot, risu, Biot_Prec, Biot_Suc, Delta_Prec, Delta_Suc)
 
                 Delta(Int) = risu
             Next

@@ -59,10 +59,8 @@ Public Class ClsSfera
         VbIncremento = Biot_min
 
         Do
-            Dim VbVal_Rad As Single, Cicla As Integer, VbDeltan As Single
+            Dim Cicla As Integer, VbDeltan As Single
             Dim Conta As Single, VbRiga As DataRow, nDecimali As Integer
-
-            VbVal_Rad = 0
 
             Conta = NumeroDelta
             Cicla = 0
@@ -80,12 +78,11 @@ Public Class ClsSfera
             Do
                 Try
                     VbDeltan = TrovaValoreDeltan(VbIncremento, Cicla)
-                    If VbDeltan <= -20000 Then Exit Do
+                    If VbDeltan <= ValoreErrato Then Exit Do
 
                     Dim aDeltan As Single = Math.Round(VbDeltan, 6)
 
                     VbRiga(Cicla + 2) = aDeltan
-                    VbVal_Rad += Math.PI
                 Catch ex As Exception
                     ShowError()
                     Exit Do
@@ -151,7 +148,7 @@ Public Class ClsSfera
                 VbVal_Rad = VbRiga(Cicla)
                 ' A sentinel eigenvalue ends the whole routine, so neither this row nor any later
                 ' Biot row is added.
-                If VbVal_Rad <= -20000 Then Exit Sub
+                If VbVal_Rad <= ValoreErrato Then Exit Sub
 
                 ' For δ = π/2 this gives 4/π ≈ 1.2732.
                 aA = 4 * (Math.Sin(VbVal_Rad) - VbVal_Rad * Math.Cos(VbVal_Rad)) / ((2 * VbVal_Rad) - Math.Sin(2 * VbVal_Rad))
@@ -179,7 +176,6 @@ Public Class ClsSfera
                                                     30, 35, 40, 45, 50, 60, 70, 80, 90, 100}
         For Each invBiot As Single In ArrayAsseY
             Dim Biot As Single, VbRow As DataRow, Fo As Single, VbTeta As Single
-            Dim Val As Single, Nome As String, anInd As Short
             ' ----------------------------------
             VbRow = VbAvvio.DsCalcoli.PuntiDiagramma.NewRow
 
@@ -205,8 +201,7 @@ Public Class ClsSfera
                 Else
                     Continue For
                 End If
-                Val = Fo
-                Select Case Val
+                Select Case Fo
                     Case 3
                         VbRow("F1") = VbTeta
                     Case 10
@@ -219,9 +214,7 @@ Public Class ClsSfera
             ' ----------------------------------
             VbAvvio.DsCalcoli.PuntiDiagramma.Rows.Add(VbRow)
             ' ----------------------------------
-            Nome = invBiot.ToString
-            anInd = 1
-            MsgBarra(Nome, anInd, FrmDiagramma_Pelviza)
+            MsgBarra(invBiot.ToString, 1, FrmDiagramma_Pelviza)
             ' ----------------------------------
 
         Next
@@ -246,28 +239,26 @@ Public Class ClsSfera
         If Fo = 0 Then Return 1
         Try
             Dim i As Integer
-            Dim aDelta(4), aA(4) As Single, VbRtn As Single, aDelt As Single, aA_Coeff As Single
+            Dim aDelta(4), aA(4) As Single, VbRtn As Single
             ' ===================================================================================
 
             For i = 0 To aDelta.Count - 1
-                aDelta(i) = -20000
-                aA(i) = -20000
+                aDelta(i) = ValoreErrato
+                aA(i) = ValoreErrato
             Next
 
             TrovaDeltaPerBiot(Biot, aDelta)
             Trova_A_PerBiot(aDelta, aA)
 
-            If Biot = -20000 Then
-                Return -20000
+            If Biot = ValoreErrato Then
+                Return ValoreErrato
             End If
             ' --------------------------------------
             VbRtn = 0
 
             For i = 0 To aDelta.Count - 1
-                If aDelta(i) <= -20000 Or aA(i) <= -20000 Then Exit For
-                aDelt = aDelta(i)
-                aA_Coeff = aA(i)
-                VbRtn += aA_Coeff * Math.E ^ (-(aDelt ^ 2) * Fo)
+                If aDelta(i) <= ValoreErrato Or aA(i) <= ValoreErrato Then Exit For
+                VbRtn += aA(i) * Math.E ^ (-(aDelta(i) ^ 2) * Fo)
             Next
 
             ' At small Fo a truncated series can exceed 1, so the ratio is capped at the initial
@@ -306,7 +297,7 @@ Public Class ClsSfera
             Try
                 Dim Deltan As Single = TrovaValoreDeltan(Biot, Cicla)
 
-                If Deltan <= -20000 Then Exit Sub
+                If Deltan <= ValoreErrato Then Exit Sub
 
                 If Deltan >= 0 Then
                     Mdelta(Cicla) = Math.Round(Deltan, 6)
@@ -314,7 +305,6 @@ Public Class ClsSfera
                     Cicla -= 1
                 End If
 
-                Aux += Math.PI
             Catch ex As Exception
                 ShowError()
                 Exit While
@@ -335,7 +325,7 @@ Public Class ClsSfera
             VbValA = 0
 
             VbDelta = Delta(i)
-            If VbDelta <= -20000 Then Exit For
+            If VbDelta <= ValoreErrato Then Exit For
             VbValA = 4 * (Math.Sin(VbDelta) - VbDelta * Math.Cos(VbDelta)) / _
              ((2 * VbDelta) - Math.Sin(2 * VbDelta))
 
@@ -351,7 +341,7 @@ Public Class ClsSfera
     ''' For Bi = 1 the root is exactly π/2 + Indice·π, e.g. 1.570796 for Indice 0.
     ''' </summary>
     Friend Function TrovaValoreDeltan(ByVal Biot As Single, ByVal Indice As Integer) As Single
-        Dim VbIncBiot As Single, aRad, VbDeltanPrec, VbDeltanStim As Double, Pas As Single, V2 As Integer, aValF As Single
+        Dim VbIncBiot As Single, aRad, VbDeltanPrec, VbDeltanStim As Double, Pas As Single, V2 As Integer
 
         aRad = Indice * Math.PI
 
@@ -375,9 +365,8 @@ Public Class ClsSfera
             Return VbDeltanStim
         End If
 
-        Dim DeltaValore As Double = VbDeltanStim + Pas, Conta As Integer
+        Dim DeltaValore As Double = VbDeltanStim + Pas
 
-        Conta = 0
         Do
             Try
 
@@ -430,20 +419,17 @@ Public Class ClsSfera
                     End If
 
                 Else ' Se VbIncBiot=0 allora Biot = 1 e quindi i valori delta che lo soddisfano sono:
-                    aValF = aRad
-                    Return aValF
+                    Return aRad
                 End If
 
                 V2 = V2 + 1
 
                 ' Reaching 200 iterations counts as no root; callers stop on the -20000 result.
                 If V2 = 200 Then
-                    aValF = -20000
-                    Return aValF
+                    Return ValoreErrato
                 End If
             Catch ex As Exception
-                aValF = -20000
-                Return aValF
+                Return ValoreErrato
             End Try
         Loop
         Return DeltaValore
@@ -455,49 +441,46 @@ Public Class ClsSfera
 
     Friend Sub TrovaPuntiIntersezioneAsseX()
 
-        Dim Biot_Inizio As Single = 0.001
-        Dim ContaRighe As Integer = 0
-        Dim aInvBiot As Single, NewBiot As Single, Incremento As Single, VbA_min As Single
+        Dim TetaMin As Single = 0.001
+        Dim aInvBiot As Single, NewBiot As Single, Incremento As Single, VbFo As Single
         Dim MaxFo As Single, Cicla As Integer, VbRigaDati As DataRow
-        Dim aTeta As Single, aTetaMin As Single
+        Dim aTeta As Single
 
         For Each VbRigaDati In VbAvvio.DsCalcoli.PuntiDiagramma.Select("CodiceTipo ='" & _CodiceTipo & "'")
 
             aInvBiot = VbRigaDati("InvBiot")
             NewBiot = VbRigaDati("Biot")
-            Incremento = -20000
-            VbA_min = -20000
+            Incremento = ValoreErrato
+            VbFo = ValoreErrato
             MaxFo = 0
 
             ' The first null F column shows between which chart Fo values θ fell to 0.001. For
             ' example, F1 set and F2 null means the search runs from Fo 3 in steps of 1, up to 10
             ' plus one step.
             If VbRigaDati.IsNull("F1") Then
-                VbA_min = 0.125
+                VbFo = 0.125
                 Incremento = 0.125
                 MaxFo = 3
             ElseIf VbRigaDati.IsNull("F2") Then
-                VbA_min = 3
+                VbFo = 3
                 Incremento = 1
                 MaxFo = 10
             ElseIf VbRigaDati.IsNull("F3") Then
-                VbA_min = 10
+                VbFo = 10
                 Incremento = 2.5
                 MaxFo = 50
             Else
-                VbA_min = 50
+                VbFo = 50
                 Incremento = 10
                 MaxFo = 250
             End If
 
             MaxFo = MaxFo + Incremento
 
-            aTetaMin = -20000
-
             Cicla = 0
 
             Do
-                aTeta = Math.Round(TrovaTeta(NewBiot, VbA_min), 4)
+                aTeta = Math.Round(TrovaTeta(NewBiot, VbFo), 4)
 
                 If aTeta < 0 Then
                     GoTo PassaAllaSuccessivaFo
@@ -505,11 +488,9 @@ Public Class ClsSfera
 
                 ' θ is rounded to 4 decimals, so this matches only when it rounds to 0.0010; FoFin
                 ' and TetaFin are written only then.
-                If Math.Abs(aTeta - Biot_Inizio) < 0.0000001 Then
-                    VbRigaDati("FoFin") = VbA_min
+                If Math.Abs(aTeta - TetaMin) < 0.0000001 Then
+                    VbRigaDati("FoFin") = VbFo
                     VbRigaDati("TetaFin") = aTeta
-
-                    aTetaMin = aTeta
 
                     Exit Do
 
@@ -517,22 +498,21 @@ Public Class ClsSfera
 
                     ' Stepping past the target is undone and the step halved, so Fo approaches the
                     ' crossing from below.
-                    If aTeta < Biot_Inizio Then
-                        VbA_min = VbA_min - Incremento
+                    If aTeta < TetaMin Then
+                        VbFo = VbFo - Incremento
                         Incremento = Incremento / 2
                     End If
 
-                    VbA_min = VbA_min + Incremento
+                    VbFo = VbFo + Incremento
 
                 End If
                 ' The search gives up past MaxFo or after 31 trials, leaving FoFin and TetaFin
                 ' unset.
-                If VbA_min > MaxFo Then Exit Do
+                If VbFo > MaxFo Then Exit Do
                 Cicla = Cicla + 1
                 If Cicla > 30 Then Exit Do
             Loop
 PassaAllaSuccessivaFo:
-            ContaRighe = ContaRighe + 1
             MsgBarra(NewBiot.ToString, 1, FrmDiagramma_Pelviza)
         Next
 
@@ -563,13 +543,13 @@ PassaAllaSuccessivaFo:
 
             ReDim ValDeltan(10)
             For Ciclan = 0 To ValDeltan.Count - 1
-                ValDeltan(Ciclan) = -20000
+                ValDeltan(Ciclan) = ValoreErrato
             Next
 
             TrovaDeltaPerBiot(VbIncrementoBiot, ValDeltan)
 
             For Ciclo As Integer = 0 To ValDeltan.Count - 1
-                If ValDeltan(Ciclo) > -20000 Then
+                If ValDeltan(Ciclo) > ValoreErrato Then
                     aRiga(Ciclo + 2) = Math.Round(ValDeltan(Ciclo), 5)
                 End If
             Next
@@ -730,7 +710,7 @@ PassaAllaSuccessivaFo:
 
     Friend Sub PuntiCorrezione_X_L(ByRef x_l As Single, ByVal TabellaPunti As DataTable)
 
-        If x_l <= -20000 Then Exit Sub
+        If x_l <= ValoreErrato Then Exit Sub
 
         Dim VbAxBi As Double = 0.02
 
@@ -786,14 +766,14 @@ PassaAllaSuccessivaFo:
     Friend Sub TrovaPuntiTrasportoTermico_Corrente(ByVal _Biot As Single, ByVal _Fo As Single, ByVal _TipoGrafico As String)
         Dim VbSelett As String = ""
 
-        If _Biot > -20000 Then
+        If _Biot > ValoreErrato Then
             VbSelett = "CodiceTipo = '" & _CodiceTipo & "' and Biot = '" & _Biot & "' and Bi2_Fo > 0"
 
             If VbAvvio.DsCalcoli.PuntiTrasportoTermico_Corrente.Select(VbSelett).Count <= 0 Then
                 TrovaPuntiTrasportoTermico_Biot(_Biot, True)
             End If
         End If
-        If _Fo > -20000 Then
+        If _Fo > ValoreErrato Then
             VbSelett = "CodiceTipo = '" & _CodiceTipo & "' and Fo = '" & _Fo & "' and Bi2_Fo < -100 "
             If VbAvvio.DsCalcoli.PuntiTrasportoTermico_Corrente.Select(VbSelett).Count <= 0 Then
                 TrovaPuntiTrasportoTermico_Fo(_Fo, True)
@@ -805,8 +785,8 @@ PassaAllaSuccessivaFo:
 
 
         ' Either input at -20000 yields -20000 without evaluating the series.
-        If _Biot = -20000 Or _Fo = -20000 Then
-            Return -20000
+        If _Biot = ValoreErrato Or _Fo = ValoreErrato Then
+            Return ValoreErrato
         End If
 
         Return TrovaQ_Bi(_Biot, _Fo, NumeroDelta)

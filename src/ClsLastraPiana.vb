@@ -63,7 +63,7 @@ Public Class ClsLastraPiana
             Do
                 Try
                     VlDeltaRead = TrovaValoreDeltan(Biot, DeltaIn)
-                    If VlDeltaRead <= -20000 Then Exit Do
+                    If VlDeltaRead <= ValoreErratoP Then Exit Do
                     VlDeltaSave = Math.Round(VlDeltaRead, 6)
                     RighData(i + 2) = VlDeltaSave
                     ' Root n+1 lies in [nπ, nπ + π/2].
@@ -126,7 +126,7 @@ Public Class ClsLastraPiana
                 If IsDBNull(RigaTotale.Item(i)) Then Exit For
                 A = 0
                 DeltaIn = CSng(RigaTotale.Item(i))
-                If DeltaIn <= -20000 Then GoTo FINECALCOLO
+                If DeltaIn <= ValoreErratoP Then GoTo FINECALCOLO
                 ' A_n = 4 sin δ / (2δ + sin 2δ). Example: δ 0.8603 (Biot 1) gives 3.0316 / 2.7093
                 ' ≈ 1.119.
                 A = 4 * Math.Sin(DeltaIn) / (2 * DeltaIn + Math.Sin(2 * DeltaIn))
@@ -142,7 +142,7 @@ FINECALCOLO:
         Dim Biot As Single
         Dim RighTotale As DataRow
         Dim PuntoDiagramma As Single
-        Dim XL As Single
+        Dim Fo As Single
         ' All rows must be in the table before TrovaPuntiIniziali and TrovaPuntiIntersezioneAsseX
         ' run, since both read them back.
         For Each InversoDiBiot In InversoBiot
@@ -156,8 +156,8 @@ FINECALCOLO:
             RighTotale.Item("Foin") = 0
             RighTotale.Item("TetaIn") = 1
 
-            For Each XL In PuntiBaseX
-                PuntoDiagramma = TrovaTeta_0(Biot, XL)
+            For Each Fo In PuntiBaseX
+                PuntoDiagramma = TrovaTeta_0(Biot, Fo)
                 ' Values at or below 0.001 leave F1 to F3 empty. TrovaPuntiIntersezioneAsseX reads
                 ' the first empty column to bracket the crossing. Only Fo 4, 30 and 150 are
                 ' stored; the results for 0 and 700 are not kept.
@@ -166,7 +166,7 @@ FINECALCOLO:
                 'Prima era "> 0" poi ho messo 0.001 spero non abbia altri effetti
                 'Non dovrebbe influire sulle fubzioni appena non vuote
 
-                Select Case XL
+                Select Case Fo
                     Case 4 : RighTotale.Item("F1") = PuntoDiagramma
                     Case 30 : RighTotale.Item("F2") = PuntoDiagramma
                     Case 150 : RighTotale.Item("F3") = PuntoDiagramma
@@ -194,29 +194,24 @@ FINECALCOLO:
         Const VlTetaAbaco As Single = 0
         Dim MemoriD(VlMaxN) As Single
         Dim MemoriA(VlMaxN) As Single
-        Dim VlExpFoI As Integer
         Dim i As Integer
-        Dim VlSinTitI, VlDeltaI, VlAI As Single
+        Dim VlSinTitI, VlAI As Single
         Try
             For i = 0 To MemoriD.Count - 1
                 ' -20000 marks an empty slot, and the sum stops at the first one.
-                MemoriD(i) = -20000
-                MemoriA(i) = -20000
+                MemoriD(i) = ValoreErratoP
+                MemoriA(i) = ValoreErratoP
             Next
             TrovaDeltaPerBiot(Biot, MemoriD, VlMaxN)
             Trova_A_PerBiot(MemoriD, MemoriA)
             VlSinTitI = 1            'pongo Sin = 1 per lastra piana
-            If Biot = -20000 Then Return -20000
-            VlDeltaI = 0         'do un valore a DeltaI
-            VlExpFoI = 60
-            Dim VlFoRead = Fo
-            Dim VlTray As Single = -20000
+            If Biot = ValoreErratoP Then Return ValoreErratoP
             Dim MemoTeta1 As Single = 0
             For i = 0 To (MemoriD.Count - 1)
-                If MemoriD(i) <= -20000 Or MemoriA(i) <= -20000 Then Exit For
+                If MemoriD(i) <= ValoreErratoP Or MemoriA(i) <= ValoreErratoP Then Exit For
                 Dim Beta = Math.Cos(MemoriD(i) * VlTetaAbaco / VlSinTitI)
                 VlAI = MemoriA(i)
-                MemoTeta1 += VlAI * Beta * Math.E ^ (-MemoriD(i) ^ 2 * VlFoRead)
+                MemoTeta1 += VlAI * Beta * Math.E ^ (-MemoriD(i) ^ 2 * Fo)
             Next
 
             If MemoTeta1 > 1 Then MemoTeta1 = 1
@@ -239,7 +234,7 @@ FINECALCOLO:
             ' Marker entries (-20000) are left null, so readers stop at the first empty root
             ' column.
             For VlInt = 0 To m_Delta.Count - 1
-                If m_Delta(VlInt) > -20000 Then
+                If m_Delta(VlInt) > ValoreErratoP Then
                     RigaTabella(VlInt + 2) = Math.Round(m_Delta(VlInt), 5)
                 End If
             Next
@@ -260,16 +255,15 @@ FINECALCOLO:
         If Fo = 0 Then Return 1
 
         Const VlTetaAbaco As Single = 0
-        Dim VlExpFoI As Integer
         Dim i As Integer
-        Dim VlSinTitI, VlDeltaI, VlAI As Single
+        Dim VlSinTitI, VlAI As Single
         Try
             Dim VlMaxN As Single = 5 'fissare il nume max di termini della serie
             Dim MemoriD(VlMaxN) As Single
             Dim MemoriA(VlMaxN) As Single
             For i = 0 To MemoriD.Count - 1
-                MemoriD(i) = -20000
-                MemoriA(i) = -20000
+                MemoriD(i) = ValoreErratoP
+                MemoriA(i) = ValoreErratoP
             Next
 
             TrovaDeltaPerBiot(Biot, MemoriD, VlMaxN)
@@ -277,19 +271,15 @@ FINECALCOLO:
             Trova_A_PerBiot(MemoriD, MemoriA)
 
             VlSinTitI = 1            'pongo Sin = 1 per lastra piana
-            If Biot = -20000 Then Return -20000
-            VlDeltaI = 0         'do un valore a DeltaI
-            VlExpFoI = 60
-            Dim VlFoRead = Fo
-            Dim VlTray As Single = -20000
+            If Biot = ValoreErratoP Then Return ValoreErratoP
             Dim MemoTeta1 As Single = 0
             For i = 0 To (MemoriD.Count - 1)
-                If MemoriD(i) <= -20000 Or MemoriA(i) <= -20000 Then Exit For
+                If MemoriD(i) <= ValoreErratoP Or MemoriA(i) <= ValoreErratoP Then Exit For
                 Dim VlDeltaI2 = MemoriD(i)
                 Dim Beta = Math.Cos(VlDeltaI2 * VlTetaAbaco / VlSinTitI)
 
                 VlAI = MemoriA(i)
-                MemoTeta1 += VlAI * Beta * Math.E ^ (-VlDeltaI2 ^ 2 * VlFoRead)
+                MemoTeta1 += VlAI * Beta * Math.E ^ (-VlDeltaI2 ^ 2 * Fo)
             Next
 
             If MemoTeta1 > 1 Then MemoTeta1 = 1
@@ -303,14 +293,12 @@ FINECALCOLO:
     Private Sub TrovaDeltaPerBiot(ByVal Biot As Single, ByRef Mdelta() As Single, ByVal NumeroDelta As Integer)
         Dim DeltaIn As Single = 0
         Dim i As Integer = 0      'pongo il contatore dell array a 0
-        Dim intDecimali As Integer = 1
-        If Biot < 1 Then intDecimali = 2
         Dim VlDeltaRead As Single
         Dim VlDeltaSave As Single
         Do
             Try
                 VlDeltaRead = TrovaValoreDeltan(Biot, DeltaIn)
-                If VlDeltaRead <= -20000 Then Exit Do
+                If VlDeltaRead <= ValoreErratoP Then Exit Do
                 VlDeltaSave = Math.Round(VlDeltaRead, 6)
                 Mdelta(i) = VlDeltaSave
                 DeltaIn += Math.PI
@@ -332,7 +320,7 @@ FINECALCOLO:
         For VlContIn = 0 To Delta.Count - 1
             Dim A As Single = 0
             Dim DeltaIn = Delta(VlContIn)
-            If DeltaIn <= -20000 Then Exit For
+            If DeltaIn <= ValoreErratoP Then Exit For
             A = 4 * Math.Sin(DeltaIn) / (2 * DeltaIn + Math.Sin(2 * DeltaIn))
             M_A(VlContIn) = A
         Next
@@ -350,13 +338,10 @@ FINECALCOLO:
         'iterazione  il nuovo x sarà 1.4 e tg(1.4)= -5.7 quindi ancora maggiore
         'Es. Bi=0.956 x parte da 3.18 .. il valore corretto è 3.1491
 
-        Dim j As Integer
         Dim aleft As Double
         Dim aright As Double
         Dim Media As Double
-        Dim Stanghetta As Double = 1.2
         Dim xi0, xi1, yi0, yi1, m0, m1, q0, q1, mx As Double
-        j = 1
         aleft = xIn
         aright = aleft + Math.PI / 2
 
@@ -365,20 +350,20 @@ FINECALCOLO:
         Do
             If aright - aleft <= 0.000005 Then Exit Do
 
-            Dim UnUno As Double = -20000
-            Dim BiBi As Double = -20000
+            Dim CotMedia As Double = ValoreErratoP
+            Dim MediaSuBiot As Double = ValoreErratoP
 
             Try
-                UnUno = Math.Cos(Media) / Math.Sin(Media)
-                BiBi = Media / Biot
+                CotMedia = Math.Cos(Media) / Math.Sin(Media)
+                MediaSuBiot = Media / Biot
             Catch myerror As Exception
-                Return -20000
+                Return ValoreErratoP
             End Try
-            If Math.Abs(UnUno - BiBi) < 0.00001 Then Return Media
+            If Math.Abs(CotMedia - MediaSuBiot) < 0.00001 Then Return Media
 
             ' If x/Biot is still below cot(x), the root lies to the right of Media, so the left
             ' end moves up.
-            If BiBi < UnUno Then
+            If MediaSuBiot < CotMedia Then
                 aleft = Media
                 Media = (aleft + aright) / 2
             Else
@@ -386,7 +371,7 @@ FINECALCOLO:
                 Media = (aleft + aright) / 2
             End If
             i2 += 1
-            If i2 = 2000 Then Return -20000
+            If i2 = 2000 Then Return ValoreErratoP
         Loop
 
         ' If the bracket gets narrow before a midpoint meets the 0.00001 tolerance, both curves
@@ -411,27 +396,20 @@ FINECALCOLO:
     Friend Sub TrovaPuntiIntersezioneAsseX() 'Trova punti sull asse X  (FO per delta dato...)
         ' The target is PuntiAsseY.Min, which is 0.001.
         Dim VlZeroDeltaY As Single = PuntiAsseY.Min 'cerco il minimo dei punti sull'asse Y
-        Dim VlDeltaX As Single
-        Dim TetaPerX As Single
         Dim RigaPuntoDiagramma As DataRow
         Dim VlInvBiotDel As Single
-        Dim numribatto As Integer = 0
         Dim VlBiotDel As Single
         Dim VlFoPartenza As Single
-        Dim VlunValore As Single
         Dim VlSecondoValore As Single
         Dim VlSecondoValXLimite As Single
-        Dim VlO As Single
         Dim CiSono As Single
-        Dim SecondoVal As Single
-        Dim VlX As Single
         Dim RigheInput() As DataRow = DsCalcoli.PuntiDiagramma.Select("CodiceTipo ='" & _CodiceTipo & "'")
         For Each RigaPuntoDiagramma In RigheInput
 
             VlInvBiotDel = RigaPuntoDiagramma.Item("InvBiot")
             VlBiotDel = RigaPuntoDiagramma.Item("Biot")
-            VlSecondoValore = -20000
-            VlFoPartenza = -20000
+            VlSecondoValore = ValoreErratoP
+            VlFoPartenza = ValoreErratoP
             VlSecondoValXLimite = 0
             ' An empty F column means θ0 was already ≤ 0.001 at that probe Fo (4, 30 or 150). The
             ' crossing therefore lies between the previous probe and this one, and the search
@@ -460,7 +438,6 @@ FINECALCOLO:
             VlSecondoValXLimite += VlSecondoValore
             'altrimenti il punto Fo inizia dove finisce l asse delle X 
             'e quindi non trova più punti
-            VlO = -20000     'Valore Teta
 
             ' Looks for the Fo at which θ0, rounded to 4 decimals, equals the target. Fo moves
             ' forward by the step; when θ0 drops below the target, it steps back and halves the
@@ -475,7 +452,6 @@ FINECALCOLO:
                     'modifico perchè lo prima non trovava punti per biot > 10
                     RigaPuntoDiagramma.Item("FoFin") = VlFoPartenza
                     RigaPuntoDiagramma.Item("TetaFin") = CiSono
-                    VlO = CiSono
                     GoTo FINECALCOLO 'se faccio exit for esco per NonLine
                 ElseIf CiSono < VlZeroDeltaY Then
 
@@ -489,7 +465,6 @@ FINECALCOLO:
 
             Next
 FINECALCOLO:
-            numribatto += 1
             'trovato il primo punto esco dal ciclo
             MsgBarra(VlBiotDel.ToString, 1, FrmDiagramma_Pelviza)
         Next
@@ -505,7 +480,7 @@ FINECALCOLO:
         Dim ValoreFoInizio As Single 'per la ricerca dei punti iniziali (sicuri)
         Dim VlBiot As Single
         Dim InversoBiot As Single
-        Dim xL As Single
+        Dim Fo As Single
         Dim VlteTa As Single
 
         For Each PuntoDiagramma In DsCalcoli.PuntiDiagramma.Select("CodiceTipo ='" & _CodiceTipo & "'")
@@ -513,15 +488,15 @@ FINECALCOLO:
             VlBiot = CSng(PuntoDiagramma.Item("Biot"))
             ValoreFoInizio = 0.1
             If InversoBiot = 0 Then ValoreFoInizio = 0
-            xL = ValoreFoInizio
-            If xL > 0.4 Then xL -= 0.4 '(Tolgo 0.4 ad Fo per trovare punto di incontro)
-            VlteTa = Math.Round(TrovaTeta(VlBiot, xL), 4)
-            PuntoDiagramma.Item("FoIn") = xL
+            Fo = ValoreFoInizio
+            If Fo > 0.4 Then Fo -= 0.4 '(Tolgo 0.4 ad Fo per trovare punto di incontro)
+            VlteTa = Math.Round(TrovaTeta(VlBiot, Fo), 4)
+            PuntoDiagramma.Item("FoIn") = Fo
             PuntoDiagramma.Item("TetaIn") = VlteTa
             MsgBarra(VlBiot.ToString, 1, FrmDiagramma_Pelviza)
         Next
     End Sub
-#End Region 'PUNTI DIAGRAMMA RANDOM
+#End Region 'PUNTI DIAGRAMMA DA TABELLA
 
 #End Region 'PUNTI DIAGRAMMA RANDOM
 
@@ -531,7 +506,7 @@ FINECALCOLO:
     ''' <summary>
     ''' Returns both sides of cot x = x/Biot in L1 and L2, or False if computing them throws.
     ''' </summary>
-    Private Function AbaklTrovaRapportoJ(ByVal Biot As Single, ByVal x As Single, ByRef L1 As Single, ByRef L2 As Single,
+    Private Function TrovaRapportoJ(ByVal Biot As Single, ByVal x As Single, ByRef L1 As Single, ByRef L2 As Single,
     Optional ByVal Precisione As Single = 0.00001) As Boolean
 
         Try
@@ -549,42 +524,42 @@ FINECALCOLO:
 
     Friend Sub TrovaPuntiCorrezione() 'X_L
         Dim ArCorXL() As Single = {0, 0.2, 0.4, 0.6, 0.8, 0.9, 1}
-        Dim VlBiot As Double = 0.02
+        Dim VlInvBiot As Double = 0.02
         Dim DeltaN As Single
-        Dim FoInX As Double
+        Dim Biot As Double
         Dim TetaXL As Single
         Dim RigaCoefXL As DataRow
         Dim CorI As Single
-        ' The loop value is used as 1/Biot. The root and the ratio are solved for Biot = 1/VlBiot
-        ' (0.02 gives Biot 50), while column 2 stores VlBiot itself. The first Case that matches
-        ' wins, so a value on a boundary takes the smaller step. At 100 the step of 5 ends the
-        ' loop.
-        Do While VlBiot <= 100 ' Limite x avere tutti i punti possibili
+        ' The loop value is used as 1/Biot. The root and the ratio are solved for Biot =
+        ' 1/VlInvBiot (0.02 gives Biot 50), while column 2 stores VlInvBiot itself. The first Case
+        ' that matches wins, so a value on a boundary takes the smaller step. At 100 the step of 5
+        ' ends the loop.
+        Do While VlInvBiot <= 100 ' Limite x avere tutti i punti possibili
             'Leggo il delta dal grafico
-            FoInX = 1 / VlBiot
-            DeltaN = TrovaValoreDeltan(FoInX, 0)
+            Biot = 1 / VlInvBiot
+            DeltaN = TrovaValoreDeltan(Biot, 0)
             'Leggo per ogni Xl
             For Each CorI In ArCorXL
-                TetaXL = TrovaTeta_XL(FoInX, CorI)
+                TetaXL = TrovaTeta_XL(Biot, CorI)
                 RigaCoefXL = DsCalcoli.PuntiCorrezione.NewRow
                 RigaCoefXL.Item(0) = _CodiceTipo
                 RigaCoefXL.Item(1) = CorI
-                RigaCoefXL.Item(2) = VlBiot
+                RigaCoefXL.Item(2) = VlInvBiot
                 RigaCoefXL.Item(3) = DeltaN
                 RigaCoefXL.Item(4) = Math.Round(TetaXL, 4)
                 DsCalcoli.PuntiCorrezione.Rows.Add(RigaCoefXL)
             Next
             'AGGIORNAMENTO per le Xl
             'Continuo con biot diversi
-            Select Case VlBiot
+            Select Case VlInvBiot
                 Case Is < 0.1
-                    VlBiot = VlBiot + 0.005
+                    VlInvBiot = VlInvBiot + 0.005
                 Case 0.1 To 1
-                    VlBiot = VlBiot + 0.05
+                    VlInvBiot = VlInvBiot + 0.05
                 Case 1 To 10
-                    VlBiot = VlBiot + 0.5
+                    VlInvBiot = VlInvBiot + 0.5
                 Case 10 To 100
-                    VlBiot = VlBiot + 5
+                    VlInvBiot = VlInvBiot + 5
             End Select
         Loop
 
@@ -603,8 +578,7 @@ FINECALCOLO:
         'la serie (TrovaDeltaPerBiot)
         'IL VALORE DEL PRIMO DELTA PUO ESSERE RECUPERATO NEL DIAGRAMMA DELTA DATO BIOT INFINITO
         'qui lo facciamo calcolare 
-        Dim VlBiot As Double = Biot
-        Dim Dn As Single = TrovaValoreDeltan(VlBiot, 0)
+        Dim Dn As Single = TrovaValoreDeltan(Biot, 0)
 
         Return Math.Cos(Dn * X_L)
 
@@ -616,35 +590,35 @@ FINECALCOLO:
     ''' </summary>
     Friend Sub PuntiCorrezione_X_L(ByRef x_l As Single, ByVal TabellaPunti As DataTable)
         Dim RigaCoefXL As DataRow
-        Dim VlBiot As Double
+        Dim VlInvBiot As Double
         Dim Dn As Single
         Dim TetaXL As Single
-        If x_l <= -20000 Then Exit Sub
-        VlBiot = 0.02
-        Do While VlBiot <= 100 ' Limite x avere tutti i punti possibili
+        If x_l <= ValoreErratoP Then Exit Sub
+        VlInvBiot = 0.02
+        Do While VlInvBiot <= 100 ' Limite x avere tutti i punti possibili
             'Leggo il delta dal grafico
-            Dim FoInX = 1 / VlBiot
-            Dn = TrovaValoreDeltan(FoInX, 0)
+            Dim Biot = 1 / VlInvBiot
+            Dn = TrovaValoreDeltan(Biot, 0)
             'Leggo per ogni Xl
-            TetaXL = TrovaTeta_XL(FoInX, x_l)
+            TetaXL = TrovaTeta_XL(Biot, x_l)
             RigaCoefXL = TabellaPunti.NewRow
             RigaCoefXL.Item(0) = _CodiceTipo
             RigaCoefXL.Item(1) = x_l
-            RigaCoefXL.Item(2) = VlBiot
+            RigaCoefXL.Item(2) = VlInvBiot
             RigaCoefXL.Item(3) = Dn
             RigaCoefXL.Item(4) = Math.Round(TetaXL, 4)
             TabellaPunti.Rows.Add(RigaCoefXL)
             'AGGIORNAMENTO per le Xl
             'Continuo con biot diversi
-            Select Case VlBiot
+            Select Case VlInvBiot
                 Case Is < 0.1
-                    VlBiot = VlBiot + 0.005
+                    VlInvBiot = VlInvBiot + 0.005
                 Case 0.1 To 1
-                    VlBiot = VlBiot + 0.05
+                    VlInvBiot = VlInvBiot + 0.05
                 Case 1 To 10
-                    VlBiot = VlBiot + 0.5
+                    VlInvBiot = VlInvBiot + 0.5
                 Case 10 To 100
-                    VlBiot = VlBiot + 5
+                    VlInvBiot = VlInvBiot + 5
             End Select
         Loop
     End Sub
@@ -654,13 +628,11 @@ FINECALCOLO:
 #Region "TRASPORTO TERMICO"
     Friend Sub TrovaPuntiTrasportoTermico(ByVal TipoCalcolo)
         If TipoCalcolo = "Bi" Then
-            Dim PuntiBiot() As Single = NumeriBiot_PerCurve_Trasporto
-            For Each _Biot As Single In PuntiBiot
+            For Each _Biot As Single In NumeriBiot_PerCurve_Trasporto
                 TrovaPuntiTrasportoTermico_Biot(_Biot)
             Next
         Else
-            Dim PuntiFo() As Single = NumeriFo_PerCurve_Trasporto
-            For Each _Fo As Single In PuntiFo
+            For Each _Fo As Single In NumeriFo_PerCurve_Trasporto
                 TrovaPuntiTrasportoTermico_Fo(_Fo)
             Next
         End If
